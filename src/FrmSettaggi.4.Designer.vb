@@ -1,0 +1,54 @@
+Partial Class FrmSettaggi
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents LTempoMin As System.Windows.Forms.Label
+    Friend WithEvents LblMult As System.Windows.Forms.Label
+    Friend WithEvents TxtRpmMult As System.Windows.Forms.NumericUpDown
+    Friend WithEvents TableLayoutPanel2 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents TableLayoutPanel3 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents CmbOBD As System.Windows.Forms.ComboBox
+    Friend WithEvents Label33 As System.Windows.Forms.Label
+    Friend WithEvents CmbObdErrori As System.Windows.Forms.ComboBox
+    Friend WithEvents Label34 As System.Windows.Forms.Label
+    Friend WithEvents TableLayoutPanel4 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents TxCorrTemp1 As System.Windows.Forms.TextBox
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents Label36 As System.Windows.Forms.Label
+    Friend WithEvents TxCorrTemp6 As System.Windows.Forms.TextBox
+    Friend WithEvents TxCorrTemp3 As System.Windows.Forms.TextBox
+    Friend WithEvents TxCorrTemp4 As System.Windows.Forms.TextBox
+    Friend WithEvents TxCorrTemp5 As System.Windows.Forms.TextBox
+    Friend WithEvents TxCorrTemp2 As System.Windows.Forms.TextBox
+    Friend WithEvents Label37 As System.Windows.Forms.Label
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents TxCorrPress1 As System.Windows.Forms.TextBox
+    Friend WithEvents Label38 As System.Windows.Forms.Label
+    Friend WithEvents LbCorrPress1 As System.Windows.Forms.Label
+    Friend WithEvents TxCorrPress7 As System.Windows.Forms.TextBox
+    Friend WithEvents TxCorrPress4 As System.Windows.Forms.TextBox
+    Friend WithEvents TxCorrPress2 As System.Windows.Forms.TextBox
+    Friend WithEvents TxCorrPress5 As System.Windows.Forms.TextBox
+    Friend WithEvents TxCorrPress6 As System.Windows.Forms.TextBox
+    Friend WithEvents TxCorrPress3 As System.Windows.Forms.TextBox
+    Friend WithEvents Label41 As System.Windows.Forms.Label
+    Friend WithEvents Panel6 As System.Windows.Forms.Panel
+    Friend WithEvents ChkCorrTemp As System.Windows.Forms.CheckBox
+    Friend WithEvents ChkCorrPress As System.Windows.Forms.CheckBox
+    Friend WithEvents Panel7 As System.Windows.Forms.Panel
+    Friend WithEvents TxtContribIsteresi As System.Windows.Forms.NumericUpDown
+    Friend WithEvents LblContribIsteresi As System.Windows.Forms.Label
+    Friend WithEvents TableLayoutPanel5 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents Panel8 As System.Windows.Forms.Panel
+    Friend WithEvents TxtRipristinoMin As System.Windows.Forms.NumericUpDown
+    Friend WithEvents CmbRipristino As System.Windows.Forms.ComboBox
+    Friend WithEvents LblRipristino As System.Windows.Forms.Label
+    Friend WithEvents LblRitRipristino As System.Windows.Forms.Label
+    Friend WithEvents Panel9 As System.Windows.Forms.Panel
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents LblRitBoostM As System.Windows.Forms.Label
+    Friend WithEvents TxtRitBoost As System.Windows.Forms.NumericUpDown
+    Friend WithEvents LblOverBoostM As System.Windows.Forms.Label
+    Friend WithEvents TxtOverBoost As System.Windows.Forms.NumericUpDown
+    Friend WithEvents LblOverBoost As System.Windows.Forms.Label
+    Friend WithEvents LblRitBoost As System.Windows.Forms.Label
+End Class
