@@ -28,7 +28,7 @@ Partial Public Class FrmMain
         If e.KeyCode <> Keys.F1 And e.KeyCode <> Keys.F2 And e.KeyCode <> Keys.Space Then
             Exit Sub
         End If
-        If stSETTipoIniettore = 0 Then
+        If elios.stSETTipoIniettore = 0 Then
             MsgBox(CText("Selezionare Tipo Iniettore"), MsgBoxStyle.Exclamation)
             Exit Sub
         Else
@@ -38,7 +38,7 @@ Partial Public Class FrmMain
             TimerMain.Enabled = False
             System.Threading.Thread.Sleep(500)
             'lancio la richiesta di sistemazione
-            AttesaCommutazione = True
+            elios.AttesaCommutazione = True
             'quindi vado a fare la richiesta al mio pegasus di modificare
             If e.KeyCode = Keys.F1 Then 'F1 Benzina
                 elios.Commuta(0, False)
@@ -101,7 +101,7 @@ Partial Public Class FrmMain
         tmpStr = CommonLib.ReadResources("Message.Finding", False)
 
         'fisso per analisi dati Bootloader
-        If stBootloader Then
+        If elios.stBootloader Then
             LblInfo.Text = "NO FIRMWARE"
             MenuItem6_Click_1(Nothing, Nothing)
         Else
@@ -432,23 +432,23 @@ Partial Public Class FrmMain
         End If
         ' While a switch is pending, the state label shows the waiting text and keeps its previous
         ' colour.
-        If stAttesaCommutazione = 1 Then
+        If elios.stAttesaCommutazione = 1 Then
             tmpStr = CommonLib.ReadResources("Message.ECUState.Attesa", False)
             LblStato.Text = tmpStr
         Else
-            If stStato = SoStatoCode.Off Then
+            If elios.stStato = SoStatoCode.Off Then
                 LblStato.ForeColor = Color.Gray
                 tmpStr = CommonLib.ReadResources("Message.ECUState.Off", False)
                 LblStato.Text = tmpStr
-            ElseIf stStato = SoStatoCode.Benzina Then
+            ElseIf elios.stStato = SoStatoCode.Benzina Then
                 LblStato.ForeColor = Color.Red
                 tmpStr = CommonLib.ReadResources("Message.ECUState.Benzina", False)
                 LblStato.Text = tmpStr
-            ElseIf stStato = SoStatoCode.Gpl Then
+            ElseIf elios.stStato = SoStatoCode.Gpl Then
                 LblStato.ForeColor = Color.LightBlue
                 ' The gas state shows the methane label whenever the feed type is anything other
                 ' than Gpl.
-                If stSETTipoAlimentazione = TipoAlimentazioneCode.Gpl Then
+                If elios.stSETTipoAlimentazione = TipoAlimentazioneCode.Gpl Then
                     tmpStr = CommonLib.ReadResources("Message.ECUState.Gpl", False)
                 Else
                     tmpStr = CText("METANO")
@@ -480,8 +480,8 @@ Partial Public Class FrmMain
     Private Sub ReadSetting()
         FlagCaricaMappa = True
         FlagCaricaSetting = True
-        AttesaSetting = True
-        AttesaMappaRead = True
+        elios.AttesaSetting = True
+        elios.AttesaMappaRead = True
     End Sub
 
     Private Function WriteSetting(ByVal flWait As Boolean) As Boolean
@@ -492,11 +492,11 @@ Partial Public Class FrmMain
         Cursor = Cursors.WaitCursor
         ' Polling stops before the settings are sent and restarts only after the progress window
         ' closes.
-        StopTimer()
+        elios.StopTimer()
         TimerMain.Enabled = False
         System.Threading.Thread.Sleep(500)
-        AttesaWriteSetting = True
-        SetSetting()
+        elios.AttesaWriteSetting = True
+        elios.SetSetting()
         testo = CText("Invio Dati in corso...")
 
         FrmProgress.Barra.Maximum = 100
@@ -509,7 +509,7 @@ Partial Public Class FrmMain
         ' This waits at most about one second, in 100 steps of 10 ms. The loop ends early once
         ' AttesaWriteSetting is cleared.
         For i = 1 To 100
-            If Not AttesaWriteSetting Then Exit For
+            If Not elios.AttesaWriteSetting Then Exit For
             FrmProgress.Barra.Value = i
             System.Threading.Thread.Sleep(10)
         Next
@@ -527,7 +527,7 @@ Partial Public Class FrmMain
             FrmProgress.Hide()
         End If
 
-        StarTimer()
+        elios.StarTimer()
         TimerMain.Enabled = True
         Cursor = Cursors.Default
         Return x

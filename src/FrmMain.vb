@@ -53,6 +53,8 @@ Partial Public Class FrmMain
     Private barraBenz As CProgressBar
     Private barraGpl As CProgressBar
     Private NumInvio As Integer
+    Private AttesaValori As Boolean
+    Private NumFailed As Integer
     Private Numric As Integer
     ''' <summary>
     ''' Dim at class level means Private. This field is not visible outside the form.
@@ -176,7 +178,7 @@ Partial Public Class FrmMain
     Private WithEvents LbDiagnosi As System.Windows.Forms.Label
     Private WithEvents LbMappa As System.Windows.Forms.Label
     Private WithEvents LbMonitor As System.Windows.Forms.Label
-    Private WithEvents LblInfo As System.Windows.Forms.Label
+    Friend WithEvents LblInfo As System.Windows.Forms.Label
     Private WithEvents PanelSpie As System.Windows.Forms.Panel
     Private WithEvents LblStato As System.Windows.Forms.Label
     Private WithEvents PanelFrame As System.Windows.Forms.Panel

@@ -370,7 +370,7 @@ Public Class CGraph
 		gr.DrawString(UmString, TextFont, ColorUm, xPos + gWidth - GuiSize.Width, yPos)
 		pic.Refresh()
 	End Sub
-	Public Sub SetValues(ByVal valore1 As Single, ByVal valore2 As Single, ByVal valore3 As Single, ByVal valore4 As Single, Optional rpm As Long = 0, Optional tinj As Double = 0.0)
+	Public Sub SetValues(ByVal valore1 As Single, Optional ByVal valore2 As Single = 0, Optional ByVal valore3 As Single = 0, Optional ByVal valore4 As Single = 0, Optional rpm As Long = 0, Optional tinj As Double = 0.0)
 		Dim key As String
 		Dim LineTemp As CLine
 		Dim X1 As Integer

@@ -176,7 +176,7 @@ Public Class TGAS
             trama.fine = "end"
 
             Dim mCalibr As New tMappaCalibr
-            trama.mappaCalibr.CorrCalibr = matToString(MappaCalibr)
+            trama.mappaCalibr.CorrCalibr = matToString(Mappa.MapCalibr)
             trama.MappaSemplice = ""
             ' Joins all 21 values with ";" and no trailing separator. For example, 21 zeros give
             ' "0;0;...;0" with 20 separators.

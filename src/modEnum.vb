@@ -29,3 +29,20 @@ Friend Enum EForm
     Grafico
     GraficoObd
 End Enum
+
+''' <summary>
+''' The fuel state the control unit reports (stStato).
+''' </summary>
+Public Enum SoStatoCode
+    Off = -1
+    Benzina = 0
+    Gpl = 1
+End Enum
+
+Public Enum TipoAlimentazioneCode
+    Gpl = 0
+End Enum
+
+Public Enum StAlimentazione
+    TORVILIN_STD = 0
+End Enum

@@ -1,0 +1,3 @@
+Public Class FrmAboutBox
+
+End Class

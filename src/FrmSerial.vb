@@ -1,0 +1,3 @@
+Public Class FrmSerial
+
+End Class

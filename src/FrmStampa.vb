@@ -1,0 +1,3 @@
+Public Class FrmStampa
+
+End Class
