@@ -39,7 +39,22 @@ Public Class Seriale
         LastBuffer = " "
 
         AddHandler hserial.DataReceived, AddressOf HandlerDataReceived
+        ' Mono never raises DataReceived, so there a background loop hands waiting data to the handler.
+        If Type.GetType("Mono.Runtime") IsNot Nothing Then
+            Dim lettore As New Threading.Thread(AddressOf LeggiSuMono) With {.IsBackground = True}
+            lettore.Start()
+        End If
 
+    End Sub
+
+    Private Sub LeggiSuMono()
+        Do
+            Try
+                If hserial.IsOpen AndAlso hserial.BytesToRead > 0 Then HandlerDataReceived(hserial, Nothing) Else Threading.Thread.Sleep(10)
+            Catch ex As Exception
+                Threading.Thread.Sleep(10)
+            End Try
+        Loop
     End Sub
 
     Public Sub ResetLastTime()

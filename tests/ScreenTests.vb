@@ -22,4 +22,16 @@ Public Class ScreenTests
             Pegasus.CommonLib.LanguageSelected = "it"
         End Try
     End Sub
+
+    <Fact>
+    Public Sub EveryFormConstructsWithItsResources()
+        TestEnv.LoadTexts()
+        Dim forms() As Form = {New Pegasus.FrmMain, New Pegasus.FrmMappa, New Pegasus.FrmCalibr, New Pegasus.FrmConnect,
+            New Pegasus.FrmLavoro, New Pegasus.FrmMarche, New Pegasus.FrmRegistr, New Pegasus.FrmSalva,
+            New Pegasus.Frmemail, New Pegasus.FrmScheda, New Pegasus.frmIniettori, New Pegasus.FrmAboutBox}
+        For Each f As Form In forms
+            Assert.True(f.Controls.Count > 0, f.Name)
+            f.Dispose()
+        Next
+    End Sub
 End Class

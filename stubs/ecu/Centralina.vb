@@ -1,0 +1,378 @@
+' Stand-in for the control unit (ECU) that Pegasus calibrates: a device, played by this console
+' program over a virtual serial cable (see stubs/start.sh). It keeps a state that moves (engine,
+' temperatures, fuel state, counters, errors...) and answers from it; what is written reads back.
+'
+' Usage: mono EcuStandIn.exe --port PATH [--bootloader] [--no-injector-type]
+'   PATH is the device end of the cable. Commands read from standard input, one a line:
+'     mute / unmute       stop answering (as an unplugged unit) / answer again
+'     restart             start again: volatile state reset, the start-up frame "1R00..." is sent
+'     temp N              the engine temperature becomes N degrees
+'     quit
+'
+' Protocol. Each frame is "<" body checksum ">", the checksum being Chr(71 + (sum of the body's
+' character codes) Mod 10). A request body is "0", R (read) or W (write), a two-character code and
+' its data; the reply body is "1", the same letter and code, then the data. Numbers are upper-case
+' hex, of the width given; "s" marks a signed value (two's complement of that width).
+'   0R00            probe -> 1R00 tick(4) firmware(3x2) hardware(8 chars) unit number(8); also sent
+'                   unasked when the unit starts. A unit with no firmware answers every request
+'                   with 1WF0.
+'   0R01            live values -> 1R01 rpm(4) engine temperature raw(4) gas pressure raw(4)
+'                   battery raw(4) lambda1 mV(4) lambda2 mV(4) MAP raw(4) gas temperature raw(4)
+'                   fuel state(2: FF off, 00 petrol, 01 gas) switch pending(1) switch refusal
+'                   reason(1) OBD present(1) OBD type(2, FF none) MIL(1) rpm signal present(1)
+'                   rpm split(1) errors held(2) LED set(1) level ADC(4) strategy LEDs(2: bit 0
+'                   acceleration, 1 overboost, 2 idle recovery, 3 valve saver, 4 transients,
+'                   5 petrol contribution) fuel trims bank 1, bank 2, long bank 1, long bank 2
+'                   (2s each) petrol injection time 1/100 ms(4) solenoid valve 1 and 2 (2 each, mA/14)
+'                   calibration progress(2) calibration correction(2s)
+'   0R02            injectors -> 1R02 then 8 times: flags(1: bit 0 fitted, 1 enabled, 2 fault)
+'                   petrol time 1/100 ms(4) gas time 1/100 ms(4) correction(2s)
+'   0R03            counters -> 1R03 petrol ticks(8) gas ticks(8) partial ticks(8) life ticks(8)
+'                   calibrations(4) first calibration DD MM YY(2 each) last DD MM YY(2 each)
+'   0R10            parameters -> 1R10 then 127 parameters (4s each; see the P_ constants)
+'   0W10 + 127x(4s) parameters written -> 1W10
+'   0W20 + fuel(2: 00 petrol, 01 gas, FF the other) + at once(1) -> 1W20 result(1): 0 accepted
+'                   (the switch follows after a short wait, unless at once), 1 engine temperature
+'                   below the switch temperature, 2 no injector type set, 3 engine not running
+Imports System.Text
+
+Module Centralina
+
+    Const TickXSec As Integer = 100
+    Const NumParametri As Integer = 127
+    Const NumIniettori As Integer = 8
+    ' The parameters this unit acts on, by their place in the parameter block.
+    Const P_TemperMin As Integer = 1
+    Const P_RipristinoMin As Integer = 5
+    Const P_OverBOOST As Integer = 8
+    Const P_TipoInniettore As Integer = 13
+    Const P_SensoreTemperatura As Integer = 15
+    Const P_StrategiaAcc As Integer = 16
+    Const P_LedSet As Integer = 19
+    Const P_SVEnabled As Integer = 48
+    Const P_Transitori As Integer = 63
+    Const P_ContributoBenzina As Integer = 73
+    Const P_TipoAlimentazione As Integer = 80
+    Const P_TipoSensoreTemperaturaGas As Integer = 81
+    Const P_TipoSensorePressione As Integer = 82
+
+    ' Thermistor curves: ADC (inverted) every 5 degrees from -40 (NTC 4.7) and every 10 (NTC 10).
+    ReadOnly Ntc47() As Integer = {961, 939, 911, 876, 835, 787, 734, 676, 615, 552, 491, 432, 378, 327, 282, 243, 208, 178, 152, 130, 112, 96, 82, 71, 61, 53, 46, 40, 35, 31, 27, 24, 21, 19, 17, 15, 13, 12, 11}
+    ReadOnly Ntc10() As Integer = {993, 967, 926, 865, 780, 679, 568, 458, 358, 274, 207, 156, 117, 88, 67, 51, 39, 31}
+
+    ReadOnly Firmware() As Integer = {1, 3, 5}
+    Const Hardware As String = "07100002"
+    Const NumeroUnita As Long = &H12345
+
+    Private ReadOnly blocco As New Object
+    Private uscita As Stream
+    Private muto, bootloader As Boolean
+    Private ReadOnly parametri(NumParametri - 1) As Integer
+    Private ReadOnly rnd As New Random
+
+    ' The engine and the unit's state.
+    Private inizio As DateTime = DateTime.Now
+    Private giri, temperatura, tempoBenzina, livello As Double
+    Private stato As Integer
+    Private statoRichiesto As Integer
+    Private commutaAlle As DateTime = DateTime.MaxValue
+    Private motivo As Integer
+    Private ReadOnly fitted(NumIniettori - 1), abilitato(NumIniettori - 1), guasto(NumIniettori - 1) As Boolean
+    Private ReadOnly correzione(NumIniettori - 1) As Integer
+    Private trim1, trim2, trimL1, trimL2 As Integer
+    Private tickBenzina, tickGpl, tickParziale, tickVita As Long
+    Private calibrazioni As Integer
+    Private primaCalibr, ultimaCalibr As DateTime
+    Private ReadOnly errori As New List(Of Integer())
+    Private giriPrima As Double
+
+    Sub Main(ByVal args() As String)
+        Dim porta As String = ""
+        Dim tipoIniettore As Integer = 1
+        For i As Integer = 0 To args.Length - 1
+            Select Case args(i)
+                Case "--port" : porta = args(i + 1)
+                Case "--bootloader" : bootloader = True
+                Case "--no-injector-type" : tipoIniettore = 0
+            End Select
+        Next
+        If porta = "" Then
+            Console.Error.WriteLine("usage: EcuStandIn.exe --port PATH [--bootloader] [--no-injector-type]")
+            Environment.Exit(2)
+        End If
+        ' Factory parameters: switch to gas above 35 degrees, NTC 4.7 engine sensor, LPG feed.
+        parametri(P_TemperMin) = 35
+        parametri(P_TipoInniettore) = tipoIniettore
+        parametri(P_SensoreTemperatura) = 1
+        parametri(P_LedSet) = 1
+        parametri(P_StrategiaAcc) = 150
+        parametri(P_TipoSensoreTemperaturaGas) = 1
+        For i As Integer = 0 To NumIniettori - 1
+            fitted(i) = i < 4
+            abilitato(i) = fitted(i)
+        Next
+        errori.Add(New Integer() {4, 1180})
+        Avvia()
+
+        Dim ingresso As New FileStream(porta, FileMode.Open, FileAccess.Read, FileShare.ReadWrite, 1)
+        uscita = New FileStream(porta, FileMode.Open, FileAccess.Write, FileShare.ReadWrite, 1)
+        Dim lettore As New Thread(Sub() Ascolta(ingresso)) With {.IsBackground = True}
+        lettore.Start()
+        Dim motore As New Thread(AddressOf Gira) With {.IsBackground = True}
+        motore.Start()
+        Console.WriteLine("control unit stand-in on " & porta)
+        Invia("1R00" & Identita())
+
+        Do
+            Dim riga As String = Console.ReadLine()
+            If riga Is Nothing Then
+                Thread.Sleep(Timeout.Infinite)
+            End If
+            Dim parti() As String = riga.Trim.Split(" "c)
+            SyncLock blocco
+                Select Case parti(0)
+                    Case "mute" : muto = True
+                    Case "unmute" : muto = False
+                    Case "restart"
+                        Avvia()
+                        Invia("1R00" & Identita())
+                    Case "temp" : temperatura = Val(parti(1))
+                    Case "quit" : Exit Do
+                End Select
+            End SyncLock
+        Loop
+    End Sub
+
+    ''' <summary>What a start of the unit resets.</summary>
+    Private Sub Avvia()
+        inizio = DateTime.Now
+        stato = 0
+        statoRichiesto = 0
+        commutaAlle = DateTime.MaxValue
+        motivo = 0
+        If temperatura = 0 Then temperatura = 25
+        If livello = 0 Then livello = 700
+    End Sub
+
+    Private Function Identita() As String
+        Return H(TickXSec, 4) & H(Firmware(0), 2) & H(Firmware(1), 2) & H(Firmware(2), 2) & Hardware & H(NumeroUnita, 8)
+    End Function
+
+    ''' <summary>Upper-case hex of the given width; negative values in two's complement.</summary>
+    Private Function H(ByVal valore As Long, ByVal cifre As Integer) As String
+        Dim modulo As Long = CLng(2 ^ (4 * cifre))
+        Dim v As Long = ((valore Mod modulo) + modulo) Mod modulo
+        Return Hex(v).PadLeft(cifre, "0"c)
+    End Function
+
+    Private Function Leggi(ByVal testo As String, ByVal da As Integer, ByVal cifre As Integer) As Integer
+        Dim v As Integer = CInt("&H" & Mid(testo, da, cifre) & "&")
+        If v >= 2 ^ (4 * cifre - 1) Then v -= CInt(2 ^ (4 * cifre))
+        Return v
+    End Function
+
+    Private Function CheckSum(ByVal corpo As String) As Char
+        Dim somma As Integer = 0
+        For Each c As Char In corpo
+            somma += AscW(c)
+        Next
+        Return Chr(71 + somma Mod 10)
+    End Function
+
+    Private Sub Invia(ByVal corpo As String)
+        Dim frame() As Byte = Encoding.ASCII.GetBytes("<" & corpo & CheckSum(corpo) & ">")
+        Try
+            uscita.Write(frame, 0, frame.Length)
+            uscita.Flush()
+        Catch ex As IOException
+            Console.Error.WriteLine("cable: " & ex.Message)
+        End Try
+    End Sub
+
+    ''' <summary>Reads the cable, splits it into frames and answers each one with a right checksum.</summary>
+    Private Sub Ascolta(ByVal ingresso As Stream)
+        Dim frame As New StringBuilder
+        Dim dentro As Boolean = False
+        Dim buffer(255) As Byte
+        Do
+            Dim n As Integer = ingresso.Read(buffer, 0, buffer.Length)
+            If n <= 0 Then
+                Thread.Sleep(20)
+                Continue Do
+            End If
+            For i As Integer = 0 To n - 1
+                Dim c As Char = Chr(buffer(i))
+                If c = "<"c Then
+                    frame.Clear()
+                    dentro = True
+                ElseIf c = ">"c AndAlso dentro Then
+                    dentro = False
+                    Dim testo As String = frame.ToString
+                    If testo.Length >= 2 AndAlso CheckSum(testo.Substring(0, testo.Length - 1)) = testo(testo.Length - 1) Then
+                        SyncLock blocco
+                            Dim risposta As String = Rispondi(testo.Substring(0, testo.Length - 1))
+                            If risposta IsNot Nothing AndAlso Not muto Then Invia(risposta)
+                        End SyncLock
+                    End If
+                ElseIf dentro Then
+                    frame.Append(c)
+                End If
+            Next
+        Loop
+    End Sub
+
+    Private Function Rispondi(ByVal richiesta As String) As String
+        If richiesta.Length < 4 OrElse richiesta(0) <> "0"c Then Return Nothing
+        Dim comando As String = richiesta.Substring(1, 3)
+        Dim dati As String = richiesta.Substring(4)
+        If bootloader Then Return "1WF0"
+        Select Case comando
+            Case "R00" : Return "1R00" & Identita()
+            Case "R01" : Return "1R01" & ValoriLive()
+            Case "R02"
+                Dim s As New StringBuilder("1R02")
+                For i As Integer = 0 To NumIniettori - 1
+                    Dim flag As Integer = If(fitted(i), 1, 0) Or If(abilitato(i), 2, 0) Or If(guasto(i), 4, 0)
+                    s.Append(H(flag, 1)).Append(H(TempoIniettore(i, 0), 4)).Append(H(TempoIniettore(i, 1), 4)).Append(H(correzione(i), 2))
+                Next
+                Return s.ToString
+            Case "R03"
+                Return "1R03" & H(tickBenzina, 8) & H(tickGpl, 8) & H(tickParziale, 8) & H(tickVita, 8) & H(calibrazioni, 4) & Data(primaCalibr) & Data(ultimaCalibr)
+            Case "R10"
+                Dim s As New StringBuilder("1R10")
+                For Each p As Integer In parametri
+                    s.Append(H(p, 4))
+                Next
+                Return s.ToString
+            Case "W10"
+                If dati.Length < NumParametri * 4 Then Return Nothing
+                For i As Integer = 0 To NumParametri - 1
+                    parametri(i) = Leggi(dati, i * 4 + 1, 4)
+                Next
+                Return "1W10"
+            Case "W20"
+                If dati.Length < 3 Then Return Nothing
+                Return "1W20" & H(Commuta(Leggi(dati, 1, 2), dati(2) = "1"c), 1)
+        End Select
+        Return Nothing
+    End Function
+
+    ''' <summary>Asks for a fuel; the answer is 0 when the switch will happen, else the reason why not.</summary>
+    Private Function Commuta(ByVal carburante As Integer, ByVal subito As Boolean) As Integer
+        If carburante < 0 Then carburante = If(stato = 1 OrElse statoRichiesto = 1, 0, 1)
+        If carburante = 1 Then
+            If giri < 300 Then motivo = 3 : Return motivo
+            If parametri(P_TipoInniettore) = 0 Then motivo = 2 : Return motivo
+            If temperatura < parametri(P_TemperMin) Then motivo = 1 : Return motivo
+        End If
+        motivo = 0
+        statoRichiesto = carburante
+        commutaAlle = If(subito, DateTime.Now, DateTime.Now.AddMilliseconds(1500))
+        Return 0
+    End Function
+
+    Private Function Data(ByVal d As DateTime) As String
+        If d = DateTime.MinValue Then Return "000000"
+        Return H(d.Day, 2) & H(d.Month, 2) & H(d.Year Mod 100, 2)
+    End Function
+
+    ''' <summary>Injection time in 1/100 ms of injector i on petrol (0) or gas (1).</summary>
+    Private Function TempoIniettore(ByVal i As Integer, ByVal gas As Integer) As Integer
+        If Not fitted(i) OrElse Not abilitato(i) Then Return 0
+        If gas = 1 AndAlso stato <> 1 Then Return 0
+        If gas = 0 AndAlso stato = 1 Then Return CInt(tempoBenzina * 100)
+        Return CInt(tempoBenzina * 100 * (1 + correzione(i) / 100.0) * If(gas = 1, 1.15, 1))
+    End Function
+
+    Private Function ValoriLive() As String
+        Dim s As New StringBuilder
+        s.Append(H(CLng(giri), 4))
+        s.Append(H(AdcTemperatura(temperatura, parametri(P_SensoreTemperatura)), 4))
+        Dim pressione As Double = If(stato = 1, 1.15, 1.0) + rnd.NextDouble * 0.05
+        s.Append(H(AdcPressione(pressione, parametri(P_TipoSensorePressione)), 4))
+        s.Append(H(CLng((13.8 + rnd.NextDouble * 0.3) * 1000 / (4 * 4.8828)), 4))
+        Dim t As Double = (DateTime.Now - inizio).TotalSeconds
+        s.Append(H(CLng(450 + 400 * Math.Sin(t * 3)), 4)).Append(H(CLng(450 + 400 * Math.Sin(t * 3 + 1)), 4))
+        Dim mapVolt As Double = 0.35 + 0.5 * (giri - 850) / 2200
+        s.Append(H(CLng((mapVolt - 0.31) * 575 / 0.69 + 239), 4))
+        s.Append(H(AdcTemperatura(15 + (temperatura - 25) * 0.3, parametri(P_TipoSensoreTemperaturaGas)), 4))
+        s.Append(H(stato, 2))
+        s.Append(If(statoRichiesto <> stato, "1", "0")).Append(H(motivo, 1))
+        Dim codiciObd As Integer = 1
+        s.Append("1").Append(H(1, 2)).Append(If(codiciObd > 0, "1", "0"))
+        s.Append(If(giri > 0, "1", "0")).Append("0")
+        s.Append(H(errori.Count, 2))
+        s.Append(If(parametri(P_LedSet) <> 0, "1", "0"))
+        s.Append(H(CLng(livello), 4))
+        Dim led As Integer = 0
+        If parametri(P_StrategiaAcc) > 0 AndAlso giri - giriPrima > 30 Then led = led Or 1
+        If parametri(P_OverBOOST) > 0 AndAlso mapVolt > 0.8 Then led = led Or 2
+        If parametri(P_RipristinoMin) > 0 AndAlso stato = 1 AndAlso giri < 1000 Then led = led Or 4
+        If parametri(P_SVEnabled) <> 0 AndAlso stato = 1 Then led = led Or 8
+        If parametri(P_Transitori) <> 0 AndAlso Math.Abs(giri - giriPrima) > 30 Then led = led Or 16
+        If parametri(P_ContributoBenzina) <> 0 AndAlso stato = 1 AndAlso giri > 2500 Then led = led Or 32
+        s.Append(H(led, 2))
+        s.Append(H(trim1, 2)).Append(H(trim2, 2)).Append(H(trimL1, 2)).Append(H(trimL2, 2))
+        s.Append(H(CLng(tempoBenzina * 100), 4))
+        s.Append(H(If(stato = 1, 0, 25), 2)).Append(H(If(stato = 1, 30, 0), 2))
+        s.Append(H(0, 2)).Append(H(0, 2))
+        Return s.ToString
+    End Function
+
+    ''' <summary>The raw reading of a temperature sensor of the given type (0 linear, 1 NTC 4.7, 2 NTC 10, 3 linear).</summary>
+    Private Function AdcTemperatura(ByVal gradi As Double, ByVal tipo As Integer) As Integer
+        Select Case tipo
+            Case 1, 2
+                Dim curva() As Integer = If(tipo = 1, Ntc47, Ntc10)
+                Dim passo As Double = If(tipo = 1, 5, 10)
+                Dim x As Double = Math.Max(0, Math.Min(curva.Length - 1, (gradi + 40) / passo))
+                Dim i As Integer = Math.Min(CInt(Math.Floor(x)), curva.Length - 2)
+                Return 1023 - CInt(curva(i) + (curva(i + 1) - curva(i)) * (x - i))
+            Case 3 : Return CInt((gradi + 0.00842) / 0.002421)
+            Case Else : Return CInt(gradi / 0.488)
+        End Select
+    End Function
+
+    ''' <summary>The raw reading of a gas pressure sensor of the given type.</summary>
+    Private Function AdcPressione(ByVal bar As Double, ByVal tipo As Integer) As Integer
+        Select Case tipo
+            Case 1 : Return CInt(bar * 204.6)
+            Case 2 : Return CInt(bar * 247.6683)
+            Case 3 : Return CInt((bar - 0.31) * 575 / 0.69 + 239)
+            Case Else : Return CInt((bar + 0.00842) / 0.002421)
+        End Select
+    End Function
+
+    ''' <summary>Moves the engine and the unit ten times a second.</summary>
+    Private Sub Gira()
+        Dim conta As Integer = 0
+        Do
+            Thread.Sleep(100)
+            SyncLock blocco
+                Dim t As Double = (DateTime.Now - inizio).TotalSeconds
+                giriPrima = giri
+                ' Idle at 850 rpm, then up towards 3000 and back, every 40 seconds.
+                giri = 850 + 1100 * (1 - Math.Cos(2 * Math.PI * t / 40)) + rnd.Next(-20, 21)
+                tempoBenzina = 2.2 + giri / 1000 * 0.8 + rnd.NextDouble * 0.1
+                If temperatura < 88 Then temperatura += 0.05
+                If DateTime.Now >= commutaAlle Then
+                    stato = statoRichiesto
+                    commutaAlle = DateTime.MaxValue
+                End If
+                trim1 = Math.Max(-25, Math.Min(25, trim1 + rnd.Next(-1, 2)))
+                trim2 = Math.Max(-25, Math.Min(25, trim2 + rnd.Next(-1, 2)))
+                conta += 1
+                If conta Mod 10 = 0 Then
+                    trimL1 = (trimL1 * 9 + trim1) \ 10
+                    trimL2 = (trimL2 * 9 + trim2) \ 10
+                    If stato = 1 Then livello = Math.Max(0, livello - 0.5)
+                End If
+                Dim ticks As Integer = TickXSec \ 10
+                tickVita += ticks
+                tickParziale += ticks
+                If stato = 1 Then tickGpl += ticks Else tickBenzina += ticks
+            End SyncLock
+        Loop
+    End Sub
+
+End Module
