@@ -14,6 +14,10 @@ End Class
 
 ''' <summary>
 ''' Everything the program says to the control unit goes through this class, which drives Seriale.
+''' Requests are "0", R or W and a two-character code with its data; the unit answers "1", the same
+''' letter and code, then its data (the frames are written down at the top of the unit's stand-in,
+''' stubs/ecu/Centralina.vb). Its own timer polls the unit; replies are decoded on Seriale's reading
+''' thread and land in the fields below, which the forms read.
 ''' </summary>
 Public Class CElios
     Public Iniettori(7) As CIniettore
@@ -68,6 +72,7 @@ Public Class CElios
     Public stCALNum As Integer
     Public stCALFirstDD As Integer
     Public stCALFirstMM As Integer
+    Public stCALFirstYY As Integer
     Public stCALLastDD As Integer
     Public stCALLastMM As Integer
     Public stCALLastYY As Integer
@@ -87,7 +92,32 @@ Public Class CElios
     Public stSETLEDSETTransitori As Boolean
     Public stSETLEDSETContributo As Boolean
 
+    ''' <summary>
+    ''' The unit's parameter block, in its order: each name is a field of Tsettaggi, an array giving
+    ''' one parameter per element, and numbers with decimals travel as hundredths. The 21 slots of
+    ''' PGAS.Inniettori follow them.
+    ''' </summary>
+    Private Shared ReadOnly Parametri() As String = {"TempoMin", "TemperMin", "TemperMinDisattivata", "Modalita", "Ritardo",
+        "RipristinoMin", "RitardoRipristinoMin", "TempoMinimo", "OverBOOST", "RitardoOverBOOST", "OBD_FLAG", "OBD_TipoCorrezioni",
+        "OBD_CancellazioniErrori", "TipoInniettore", "TipoSensoreLivello", "SensoreTemperatura", "StrategiaAcc", "RitardoStrAcc",
+        "TempMaxStrAcc", "LedSet", "RPM_TempoMinimo", "RPM_Moltiplicatore", "RPM_Calcolato", "RPM_DaSegnale", "MixFull",
+        "CkCilindri", "RpmPresent", "Attesa", "DeltaTemperatura", "CorrOnTemp", "SVEnabled", "SVCilindri", "SVGiri", "SVWait",
+        "SVTime", "SogliaCorr", "SogliaToll", "Transitori", "TempMaxTransitori", "DeltaTransitori", "DurataTransitori",
+        "CorrTransitori", "OBDProtocolType", "FineGasEnabled", "FineGasPress", "FineGasTime", "FineGasErr", "ContributoBenzina",
+        "ContributoRPMMIn", "ContributoRPMMax", "ContributoTInjMin", "ContributoTempoBenzina", "ScompensoGpl", "GiriIsteresi",
+        "TipoAlimentazione", "TipoSensoreTemperaturaGas", "TipoSensorePressione", "TipoSensorePressioneGas", "StartAndStop",
+        "AnticipoSequenza", "CorrPressEnabled", "CorrPress", "CorrOnTempEnabled", "CommutazioneACaldoEnabled",
+        "CommutazioneACaldoTemp", "PartenzeEmergenza"}
+
     Private WithEvents Ser As New Seriale
+    Private WithEvents TimerPoll As New Timer With {.Interval = 250}
+    Private passo As Integer
+    Private ultimoTentativo As DateTime = DateTime.MinValue
+    Private ultimaLetturaSetting As DateTime = DateTime.MinValue
+    Private errOnComm As Integer
+    Private parametriLetti As Boolean
+    Private stSETTipoSensoreTemperaturaGas As Integer
+    Private tickBenzina, tickGpl, tickParziale As Long
 
     Public Sub New()
         For i As Integer = 0 To Iniettori.Length - 1
@@ -113,52 +143,350 @@ Public Class CElios
         End Get
     End Property
 
+    ''' <summary>
+    ''' True once after the unit has (re)started: Seriale raises FlagRestart on every start-up frame,
+    ''' the first connection included, and reading it clears it.
+    ''' </summary>
     Public ReadOnly Property ECURestarted As Boolean
         Get
+            ECURestarted = Ser.FlagRestart
+            Ser.FlagRestart = False
         End Get
     End Property
 
+#Region " Collegamento "
+
     Public Sub StarTimer()
+        TimerPoll.Start()
     End Sub
 
     Public Sub StopTimer()
+        TimerPoll.Stop()
+    End Sub
+
+    Private Sub TimerPoll_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles TimerPoll.Tick
+        If Ser.GetNumPorta = 0 Then
+            ' Seriale's probe blocks while it waits for an answer, so a unit that is not there is
+            ' looked for every few seconds only.
+            If DateDiff(DateInterval.Second, ultimoTentativo, Now) < 4 Then Return
+            Connetti()
+            ultimoTentativo = Now
+        ElseIf Ser.Timeout Then
+            ' A unit that stops answering counts as disconnected and is probed again.
+            Disconnect()
+            ultimoTentativo = DateTime.MinValue
+        Else
+            ' Live values every other tick, injectors and counters in between; the parameters as
+            ' long as the unit's have not arrived.
+            passo = (passo + 1) Mod 4
+            If passo Mod 2 = 0 Then
+                Invia("0R01")
+            ElseIf Not parametriLetti Then
+                ReadSetting()
+            Else
+                Invia(If(passo = 1, "0R02", "0R03"))
+            End If
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Opens the port that last answered (kept in the registry; -1 when none yet, so Seriale scans
+    ''' every port) and keeps the one that answers.
+    ''' </summary>
+    Private Sub Connetti()
+        Dim porta As Integer = CInt(Val(LeggiStringaRegistro(cRegistroStr, "Porta", "-1")))
+        If Ser.Open(porta) > 0 Then
+            ScriviStringaRegistroStr(cRegistroStr, "Porta", Ser.GetNumPorta.ToString)
+            Ser.ResetLastTime()
+            parametriLetti = False
+            FlagConnect = True
+        End If
     End Sub
 
     Public Sub Disconnect()
+        Ser.Close()
+        ResetValue()
+        FlagDisconnect = True
     End Sub
 
     Public Function GetSerialPort() As Integer
+        Return Ser.GetNumPorta
     End Function
 
     Public Function GetPortName() As String
+        Return Ser.GetPortName
     End Function
 
     Public Function GetSerialError() As String
+        Return If(Ser.ErrorFound, Ser.LastError, "")
     End Function
 
-    Public Function GetErrOnComm() As String
+    Private Sub Invia(ByVal corpo As String)
+        Ser.WriteBuffer("<" & corpo & ">")
+    End Sub
+
+#End Region
+
+#Region " Risposte "
+
+    ''' <summary>Reads the fields of a reply one after the other, as hex numbers of a given width.</summary>
+    Private Class LettoreHex
+        Private ReadOnly dati As String
+        Private pos As Integer = 1
+
+        Public Sub New(ByVal dati As String)
+            Me.dati = dati
+        End Sub
+
+        Public Function Num(ByVal cifre As Integer, Optional ByVal conSegno As Boolean = False) As Integer
+            If Len(Mid(dati, pos, cifre)) < cifre Then Throw New FormatException("Risposta troppo corta")
+            Dim v As Long = Convert.ToInt64(Mid(dati, pos, cifre), 16)
+            pos += cifre
+            If conSegno AndAlso v >= 2 ^ (4 * cifre - 1) Then v -= CLng(2 ^ (4 * cifre))
+            Return CInt(v)
+        End Function
+
+        Public Function NumLungo(ByVal cifre As Integer) As Long
+            Dim v As Long = Convert.ToInt64(Mid(dati, pos, cifre), 16)
+            pos += cifre
+            Return v
+        End Function
+    End Class
+
+    Private Shared Function Hx(ByVal valore As Long, ByVal cifre As Integer) As String
+        Dim modulo As Long = CLng(2 ^ (4 * cifre))
+        Return Hex(((valore Mod modulo) + modulo) Mod modulo).PadLeft(cifre, "0"c)
+    End Function
+
+    Private Sub Ser_EvFineMessaggio(ByVal msg As String) Handles Ser.EvFineMessaggio
+        ' The last character is the frame's checksum.
+        Dim corpo As String = Mid(msg, 1, Len(msg) - 1)
+        If Len(msg) < 5 OrElse Ser.CalcCheckSum(corpo) <> Right(msg, 1) Then
+            If Mid(msg, 1, 4) = "1WF0" Then stBootloader = True
+            Return
+        End If
+        Dim r As New LettoreHex(Mid(corpo, 5))
+        Try
+            Select Case Mid(corpo, 1, 4)
+                Case "1WF0" : stBootloader = True
+                Case "1R01" : LeggiValori(r)
+                Case "1R02"
+                    For Each inj As CIniettore In Iniettori
+                        Dim flag As Integer = r.Num(1)
+                        inj.Visible = (flag And 1) <> 0
+                        inj.Enabled = (flag And 2) <> 0
+                        inj.Errore = (flag And 4) <> 0
+                        inj.MsBenzina = r.Num(4) / 100
+                        inj.MsGpl = r.Num(4) / 100
+                        inj.Correzione = r.Num(2, True)
+                    Next
+                Case "1R03"
+                    tickBenzina = r.NumLungo(8)
+                    tickGpl = r.NumLungo(8)
+                    tickParziale = r.NumLungo(8)
+                    stTotalLife = r.NumLungo(8) \ Math.Max(Ser.TickXSec, 1)
+                    stCALNum = r.Num(4)
+                    stCALFirstDD = r.Num(2) : stCALFirstMM = r.Num(2) : stCALFirstYY = r.Num(2)
+                    stCALLastDD = r.Num(2) : stCALLastMM = r.Num(2) : stCALLastYY = r.Num(2)
+                Case "1R10" : LeggiParametri(r)
+                Case "1W10" : AttesaWriteSetting = False
+                Case "1W20"
+                    errOnComm = r.Num(1)
+                    AttesaCommutazione = False
+            End Select
+        Catch ex As Exception
+            ' A reply cut short or garbled is dropped; the next poll asks again.
+        End Try
+    End Sub
+
+    Private Sub LeggiValori(ByVal r As LettoreHex)
+        stGiri = r.Num(4)
+        stTemperatura = CalcTemp(r.Num(4), stSETTpSensTemp)
+        stPressione = CalcPressione(r.Num(4), stSETTipoSensorePressione)
+        stBatt = CalcVBatt(r.Num(4))
+        stLambda1 = r.Num(4)
+        stLambda2 = r.Num(4)
+        stPressioneMap = CalcPressioneMap(r.Num(4))
+        stTemperaturaGas = CalcTemp(r.Num(4), stSETTipoSensoreTemperaturaGas)
+        stStato = r.Num(2, True)
+        stAttesaCommutazione = r.Num(1)
+        Dim motivo As Integer = r.Num(1)
+        If stAttesaCommutazione = 1 Then errOnComm = motivo
+        stOBD = r.Num(1)
+        stOBDType = r.Num(2, True)
+        stMIL = r.Num(1)
+        stRPMPresent = r.Num(1) = 1
+        stRPMSplit = r.Num(1)
+        stNumErrori = r.Num(2)
+        stLedSet = r.Num(1)
+        stADCLivello = r.Num(4)
+        Dim led As Integer = r.Num(2)
+        stSETLEDSETAccellerazione = (led And 1) <> 0
+        stSETLEDSETOverboost = (led And 2) <> 0
+        stSETLEDSETRipristinoMinimo = (led And 4) <> 0
+        stSETLEDSETSalvavalvole = (led And 8) <> 0
+        stSETLEDSETTransitori = (led And 16) <> 0
+        stSETLEDSETContributo = (led And 32) <> 0
+        stIntegratoreBank1 = r.Num(2, True)
+        stIntegratoreBank2 = r.Num(2, True)
+        stIntegratoreLBank1 = r.Num(2, True)
+        stIntegratoreLBank2 = r.Num(2, True)
+        TempoBenzina = r.Num(4) / 100
+        stElettrovalvola1 = CalcCorrElettrovalvola(r.Num(2))
+        stElettrovalvola2 = CalcCorrElettrovalvola(r.Num(2))
+        stAvanzCalibr = r.Num(2)
+        stCorrCalibr = r.Num(2, True).ToString
+        GGiri = stGiri
+        GTempoBenzina = TempoBenzina
+        stFlagShow = True
+    End Sub
+
+    ''' <summary>Clears the live values, as when no unit is connected.</summary>
+    Public Sub ResetValue()
+        stGiri = 0 : stTemperatura = 0 : stTemperaturaGas = 0 : stPressione = 0 : stPressioneMap = 0
+        stBatt = 0 : stLambda1 = 0 : stLambda2 = 0 : TempoBenzina = 0
+        stStato = SoStatoCode.Off
+        stAttesaCommutazione = 0
+        stOBD = 0 : stOBDType = -1 : stMIL = 0 : stRPMPresent = False : stRPMSplit = 0
+        stNumErrori = 0 : stADCLivello = 0
+        stIntegratoreBank1 = 0 : stIntegratoreBank2 = 0 : stIntegratoreLBank1 = 0 : stIntegratoreLBank2 = 0
+        stSETLEDSETAccellerazione = False : stSETLEDSETOverboost = False : stSETLEDSETRipristinoMinimo = False
+        stSETLEDSETSalvavalvole = False : stSETLEDSETTransitori = False : stSETLEDSETContributo = False
+        For i As Integer = 0 To Iniettori.Length - 1
+            Iniettori(i) = New CIniettore
+        Next
+        GGiri = 0
+        GTempoBenzina = 0
+    End Sub
+
+#End Region
+
+#Region " Tempi di utilizzo "
+
+    Private Function OreMinuti(ByVal tick As Long) As String
+        Dim secondi As Long = tick \ Math.Max(Ser.TickXSec, 1)
+        Return (secondi \ 3600).ToString & ":" & Format((secondi \ 60) Mod 60, "00")
     End Function
 
     Public Function GetTempoBenzina() As String
+        Return OreMinuti(tickBenzina)
     End Function
 
     Public Function GetTempoGpl() As String
+        Return OreMinuti(tickGpl)
     End Function
 
     Public Function GetTempoParziale() As String
+        Return OreMinuti(tickParziale)
     End Function
 
-    Public Sub ResetValue()
-    End Sub
+#End Region
 
+#Region " Commutazione "
+
+    ''' <summary>
+    ''' Asks for petrol (0), gas (1) or the other fuel (-1); flag asks for the switch at once.
+    ''' AttesaCommutazione stays True until the unit answers.
+    ''' </summary>
     Public Sub Commuta(ByVal codice As Integer, ByVal flag As Boolean)
+        AttesaCommutazione = True
+        Invia("0W20" & Hx(codice, 2) & If(flag, "1", "0"))
     End Sub
 
+    ''' <summary>Why the unit refused, or holds, the last fuel switch.</summary>
+    Public Function GetErrOnComm() As String
+        Select Case errOnComm
+            Case 1 : Return CText("Temperatura insufficiente per la commutazione")
+            Case 2 : Return CText("Selezionare Tipo Iniettore")
+            Case 3 : Return CText("Motore spento")
+        End Select
+        Return ""
+    End Function
+
+#End Region
+
+#Region " Settaggi "
+
+    Private Shared Function ParametroDa(ByVal valore As Object) As Integer
+        If TypeOf valore Is Boolean Then Return If(CBool(valore), 1, 0)
+        If TypeOf valore Is Integer Then Return CInt(valore)
+        Return CInt(Math.Round(CDbl(valore) * 100))
+    End Function
+
+    Private Shared Function ValoreDa(ByVal parametro As Integer, ByVal tipo As Type) As Object
+        If tipo Is GetType(Boolean) Then Return parametro <> 0
+        If tipo Is GetType(Integer) Then Return parametro
+        Return Convert.ChangeType(parametro / 100, tipo)
+    End Function
+
+    ''' <summary>Asks the unit for its parameters; AttesaSetting stays True until they arrive.</summary>
     Public Sub ReadSetting()
+        ' Callers ask on every tick while they wait: the long answer is asked for once a second.
+        If DateDiff(DateInterval.Second, ultimaLetturaSetting, Now) < 1 Then Return
+        ultimaLetturaSetting = Now
+        Invia("0R10")
     End Sub
 
-    Public Sub SetSetting()
+    Private Sub LeggiParametri(ByVal r As LettoreHex)
+        Dim valori As New List(Of Integer)
+        For i As Integer = 1 To 127
+            valori.Add(r.Num(4, True))
+        Next
+        stSETTipoIniettore = valori(13)
+        stSETTipoLivello = valori(14)
+        stSETTpSensTemp = valori(15)
+        stSETTipoAlimentazione = valori(80)
+        stSETTipoSensoreTemperaturaGas = valori(81)
+        stSETTipoSensorePressione = valori(82)
+        parametriLetti = True
+        If Not AttesaSetting Then Return
+        Dim k As Integer = 0
+        For Each nome As String In Parametri
+            Dim campo As Reflection.FieldInfo = GetType(Tsettaggi).GetField(nome)
+            Dim arr As Array = TryCast(campo.GetValue(PGAS.Settaggi), Array)
+            If arr Is Nothing Then
+                campo.SetValue(PGAS.Settaggi, ValoreDa(valori(k), campo.FieldType))
+                k += 1
+            Else
+                For i As Integer = 0 To arr.Length - 1
+                    arr.SetValue(ValoreDa(valori(k), campo.FieldType.GetElementType), i)
+                    k += 1
+                Next
+            End If
+        Next
+        For i As Integer = 0 To 20
+            PGAS.Inniettori(i) = valori(k + i)
+        Next
+        AttesaSetting = False
     End Sub
+
+    ''' <summary>Writes PGAS.Settaggi to the unit; AttesaWriteSetting stays True until it confirms.</summary>
+    Public Sub SetSetting()
+        Dim s As New Text.StringBuilder("0W10")
+        For Each nome As String In Parametri
+            Dim valore As Object = GetType(Tsettaggi).GetField(nome).GetValue(PGAS.Settaggi)
+            If TypeOf valore Is Array Then
+                For Each elemento As Object In CType(valore, Array)
+                    s.Append(Hx(ParametroDa(elemento), 4))
+                Next
+            Else
+                s.Append(Hx(ParametroDa(valore), 4))
+            End If
+        Next
+        For i As Integer = 0 To 20
+            s.Append(Hx(PGAS.Inniettori(i), 4))
+        Next
+        Invia(s.ToString)
+        ' The unit acts on what it now holds, and the monitor follows it.
+        stSETTipoIniettore = PGAS.Settaggi.TipoInniettore
+        stSETTipoLivello = PGAS.Settaggi.TipoSensoreLivello
+        stSETTpSensTemp = PGAS.Settaggi.SensoreTemperatura
+        stSETTipoAlimentazione = PGAS.Settaggi.TipoAlimentazione
+        stSETTipoSensoreTemperaturaGas = PGAS.Settaggi.TipoSensoreTemperaturaGas
+        stSETTipoSensorePressione = PGAS.Settaggi.TipoSensorePressione
+    End Sub
+
+#End Region
 
     Public Sub LeggiMappa(ByVal grid As C1FlexGrid)
     End Sub

@@ -5,6 +5,11 @@ Public Class FrmConnect
     Private Delegate Sub ShowDataDelegate()
     Private _value As Integer
     Private aTimer As New System.Timers.Timer()
+    ''' <summary>
+    ''' FrmMain's timer opens this window from its own tick, and Mono does not run a timer's tick
+    ''' again while it is still in it: this one closes the window once the unit answers.
+    ''' </summary>
+    Private WithEvents TimerCollegamento As New System.Windows.Forms.Timer With {.Interval = 500, .Enabled = True}
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Me.Close()
     End Sub
@@ -27,6 +32,10 @@ Public Class FrmConnect
         FrmMain.FlagOffline = True
     End Sub
 
+
+    Private Sub TimerCollegamento_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles TimerCollegamento.Tick
+        If FrmMain.elios.GetSerialPort > 0 Then Me.Close()
+    End Sub
 
     Private Sub PictureBox2_Click(sender As Object, e As EventArgs) Handles PictureBox2.Click
 

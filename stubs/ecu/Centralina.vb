@@ -166,7 +166,7 @@ Module Centralina
     End Function
 
     Private Function Leggi(ByVal testo As String, ByVal da As Integer, ByVal cifre As Integer) As Integer
-        Dim v As Integer = CInt("&H" & Mid(testo, da, cifre) & "&")
+        Dim v As Integer = Convert.ToInt32(Mid(testo, da, cifre), 16)
         If v >= 2 ^ (4 * cifre - 1) Then v -= CInt(2 ^ (4 * cifre))
         Return v
     End Function
