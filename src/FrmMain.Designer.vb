@@ -181,7 +181,7 @@ Partial Class FrmMain
         '
         'MenuMail
         '
-        Me.MenuMail.Enabled = False
+        Me.MenuMail.Enabled = True
         Me.MenuMail.Index = 0
         Me.MenuMail.Text = "Invia dati per e-mail"
         '
