@@ -19,6 +19,9 @@ while [ ! -e ecu-port ] || [ ! -e "COM$port" ]; do sleep 0.1; done
 : > ecu-commands.txt
 tail -n0 -F ecu-commands.txt 2>/dev/null | mono "$root/stubs/ecu/bin/Debug/net48/EcuStandIn.exe" --port "$out/ecu-port" "$@" &
 pids="$pids $!"
+# The mail server stand-in: maps smtp.mail.example to this machine, stores mail in stubs/smtp/mail/.
+smtp_pid=$(bash "$root/stubs/smtp/start-smtp.sh")
+pids="$pids $smtp_pid"
 trap 'kill $pids 2>/dev/null' EXIT
 # The program looks for the unit on the port that last answered, kept in its registry (Mono keeps
 # it under ~/.mono/registry): point it at the virtual port.
