@@ -113,7 +113,8 @@ Public Class CElios
     Private WithEvents TimerPoll As New Timer With {.Interval = 250}
     Private passo As Integer
     Private ultimoTentativo As DateTime = DateTime.MinValue
-    Private ultimaLetturaSetting As DateTime = DateTime.MinValue
+    Private ultimaRichiesta As String = ""
+    Private ultimaRichiestaAlle As DateTime = DateTime.MinValue
     Private errOnComm As Integer
     Private parametriLetti As Boolean
     Private stSETTipoSensoreTemperaturaGas As Integer
@@ -225,6 +226,18 @@ Public Class CElios
         Ser.WriteBuffer("<" & corpo & ">")
     End Sub
 
+    ''' <summary>
+    ''' For the reads that callers repeat on every tick while they wait: while its answer has not
+    ''' come, the same request goes out again after a second, so that a long answer is not asked
+    ''' for again while it arrives.
+    ''' </summary>
+    Private Sub InviaUnaVolta(ByVal corpo As String)
+        If corpo = ultimaRichiesta AndAlso DateDiff(DateInterval.Second, ultimaRichiestaAlle, Now) < 1 Then Return
+        ultimaRichiesta = corpo
+        ultimaRichiestaAlle = Now
+        Invia(corpo)
+    End Sub
+
 #End Region
 
 #Region " Risposte "
@@ -266,6 +279,7 @@ Public Class CElios
             Return
         End If
         Dim r As New LettoreHex(Mid(corpo, 5))
+        If Mid(corpo, 2, 3) = Mid(ultimaRichiesta, 2, 3) Then ultimaRichiesta = ""
         Try
             Select Case Mid(corpo, 1, 4)
                 Case "1WF0" : stBootloader = True
@@ -289,6 +303,9 @@ Public Class CElios
                     stCALFirstDD = r.Num(2) : stCALFirstMM = r.Num(2) : stCALFirstYY = r.Num(2)
                     stCALLastDD = r.Num(2) : stCALLastMM = r.Num(2) : stCALLastYY = r.Num(2)
                 Case "1R10" : LeggiParametri(r)
+                Case "1R40" : CaricaMappa(Mid(corpo, 5, 600), New LettoreHex(Mid(corpo, 605)))
+                Case "1R41" : CaricaMappa(Espandi(r), r)
+                Case "1W40", "1W41" : AttesaMappa = False
                 Case "1W10" : AttesaWriteSetting = False
                 Case "1W20"
                     errOnComm = r.Num(1)
@@ -421,10 +438,7 @@ Public Class CElios
 
     ''' <summary>Asks the unit for its parameters; AttesaSetting stays True until they arrive.</summary>
     Public Sub ReadSetting()
-        ' Callers ask on every tick while they wait: the long answer is asked for once a second.
-        If DateDiff(DateInterval.Second, ultimaLetturaSetting, Now) < 1 Then Return
-        ultimaLetturaSetting = Now
-        Invia("0R10")
+        InviaUnaVolta("0R10")
     End Sub
 
     Private Sub LeggiParametri(ByVal r As LettoreHex)
@@ -488,17 +502,101 @@ Public Class CElios
 
 #End Region
 
+#Region " Mappa "
+
+    ''' <summary>
+    ''' The map as the unit keeps it: 15 rows by 20 columns of signed bytes, row after row; the 21
+    ''' points of the simple map (PGAS.MappaSemplice) follow it in the frames.
+    ''' </summary>
+    Private Shared Function CelleHex() As String
+        Dim s As New Text.StringBuilder
+        For r As Integer = 1 To iRighe.Length - 1
+            For c As Integer = 1 To iColonne.Length - 1
+                s.Append(Hx(PGAS.Mappa.Map(r, c), 2))
+            Next
+        Next
+        Return s.ToString
+    End Function
+
+    Private Shared Function SempliceHex() As String
+        Dim s As New Text.StringBuilder
+        For k As Integer = 0 To 20
+            s.Append(Hx(PGAS.MappaSemplice(k), 2))
+        Next
+        Return s.ToString
+    End Function
+
+    ''' <summary>
+    ''' The compressed form of the cells: the number of runs (4 hex), then for each run of equal
+    ''' bytes its length and its byte (2 hex each).
+    ''' </summary>
+    Private Shared Function Comprimi(ByVal celle As String) As String
+        Dim runs As New Text.StringBuilder
+        Dim n As Integer = 0
+        Dim i As Integer = 1
+        While i <= Len(celle)
+            Dim b As String = Mid(celle, i, 2)
+            Dim k As Integer = 1
+            While k < 255 AndAlso Mid(celle, i + 2 * k, 2) = b
+                k += 1
+            End While
+            runs.Append(Hx(k, 2)).Append(b)
+            n += 1
+            i += 2 * k
+        End While
+        Return Hx(n, 4) & runs.ToString
+    End Function
+
+    Private Shared Function Espandi(ByVal r As LettoreHex) As String
+        Dim celle As New Text.StringBuilder
+        For i As Integer = 1 To r.Num(4)
+            Dim k As Integer = r.Num(2)
+            celle.Insert(celle.Length, Hx(r.Num(2), 2), k)
+        Next
+        Return celle.ToString
+    End Function
+
+    Private Sub CaricaMappa(ByVal celle As String, ByVal r As LettoreHex)
+        PGAS.Mappa.HexToMap(celle)
+        For k As Integer = 0 To 20
+            PGAS.MappaSemplice(k) = r.Num(2, True)
+        Next
+        AttesaMappaRead = False
+        AttesaMappaLoaded = True
+    End Sub
+
+    ''' <summary>
+    ''' Asks for the map (plain frame); AttesaMappaRead stays True until it arrives, then
+    ''' AttesaMappaLoaded turns True. The grid, which may be Nothing, is filled by the map page.
+    ''' </summary>
     Public Sub LeggiMappa(ByVal grid As C1FlexGrid)
+        AttesaMappaRead = True
+        InviaUnaVolta("0R40")
     End Sub
 
+    ''' <summary>As LeggiMappa, in the compressed frame of newer firmware.</summary>
     Public Sub LeggiMappaCompress(ByVal grid As C1FlexGrid)
+        AttesaMappaRead = True
+        InviaUnaVolta("0R41")
     End Sub
 
+    ''' <summary>
+    ''' Writes the grid's map (PGAS's, without a grid) to the unit; AttesaMappa stays True until it
+    ''' confirms.
+    ''' </summary>
     Public Sub InviaMappa(ByVal grid As C1FlexGrid)
+        If grid IsNot Nothing Then PGAS.Mappa.GridToMap(grid)
+        AttesaMappa = True
+        Invia("0W40" & CelleHex() & SempliceHex())
     End Sub
 
     Public Sub InviaMappaCompress(ByVal grid As C1FlexGrid)
+        If grid IsNot Nothing Then PGAS.Mappa.GridToMap(grid)
+        AttesaMappa = True
+        Invia("0W41" & Comprimi(CelleHex()) & SempliceHex())
     End Sub
+
+#End Region
 
     Public Sub LeggiErrori()
     End Sub

@@ -7,6 +7,7 @@
 '     mute / unmute       stop answering (as an unplugged unit) / answer again
 '     restart             start again: volatile state reset, the start-up frame "1R00..." is sent
 '     temp N              the engine temperature becomes N degrees
+'     rpm N               the engine is held at N rpm (0: it runs its cycle again)
 '     quit
 '
 ' Protocol. Each frame is "<" body checksum ">", the checksum being Chr(71 + (sum of the body's
@@ -34,6 +35,14 @@
 '   0W20 + fuel(2: 00 petrol, 01 gas, FF the other) + at once(1) -> 1W20 result(1): 0 accepted
 '                   (the switch follows after a short wait, unless at once), 1 engine temperature
 '                   below the switch temperature, 2 no injector type set, 3 engine not running
+'   0R40            map -> 1R40 then the 15 x 20 map cells (2s each, row after row) and the 21
+'                   points of the simple map (2s each)
+'   0W40 + the same data: map written -> 1W40
+'   0R41, 0W41 + data -> 1R41 + data, 1W41: the same in the compressed frame, where the cells are
+'                   the number of runs (4) then, for each run of equal cells, its length (2) and
+'                   the cell (2s); the simple map follows as in 0R40
+' On gas the engine's own control unit corrects the petrol injection time by the mixture error:
+' the correction this engine needs on gas (12 %) less the map cell at the current rpm and time.
 Imports System.Text
 
 Module Centralina
@@ -85,6 +94,12 @@ Module Centralina
     Private primaCalibr, ultimaCalibr As DateTime
     Private ReadOnly errori As New List(Of Integer())
     Private giriPrima As Double
+    Private giriFissi As Integer
+    Private ReadOnly mappa(15, 20) As Integer
+    Private ReadOnly semplice(20) As Integer
+    Const CorrezioneNecessaria As Integer = 12
+    ReadOnly RigheGiri() As Integer = {0, 1000, 1500, 2000, 2500, 3000, 3500, 4000, 4500, 5000, 5500, 6000, 6500, 7000, 7500, 8000}
+    ReadOnly ColonneTempo() As Integer = {0, 1, 2, 3, 4, 5, 6, 7, 8, 9, 10, 12, 14, 16, 18, 20, 22, 24, 26, 28, 30}
 
     Sub Main(ByVal args() As String)
         Dim porta As String = ""
@@ -137,6 +152,7 @@ Module Centralina
                         Avvia()
                         Invia("1R00" & Identita())
                     Case "temp" : temperatura = Val(parti(1))
+                    Case "rpm" : giriFissi = CInt(Val(parti(1)))
                     Case "quit" : Exit Do
                 End Select
             End SyncLock
@@ -250,6 +266,22 @@ Module Centralina
                     parametri(i) = Leggi(dati, i * 4 + 1, 4)
                 Next
                 Return "1W10"
+            Case "R40" : Return "1R40" & CelleHex() & SempliceHex()
+            Case "R41" : Return "1R41" & Comprimi(CelleHex()) & SempliceHex()
+            Case "W40", "W41"
+                Dim celle As String = dati
+                Dim pos As Integer = 601
+                If comando = "W41" Then
+                    celle = Espandi(dati, pos)
+                End If
+                If celle.Length < 600 OrElse dati.Length < pos + 41 Then Return Nothing
+                For i As Integer = 0 To 299
+                    mappa(i \ 20 + 1, i Mod 20 + 1) = Leggi(celle, i * 2 + 1, 2)
+                Next
+                For k As Integer = 0 To 20
+                    semplice(k) = Leggi(dati, pos + k * 2, 2)
+                Next
+                Return "1" & comando
             Case "W20"
                 If dati.Length < 3 Then Return Nothing
                 Return "1W20" & H(Commuta(Leggi(dati, 1, 2), dati(2) = "1"c), 1)
@@ -269,6 +301,65 @@ Module Centralina
         statoRichiesto = carburante
         commutaAlle = If(subito, DateTime.Now, DateTime.Now.AddMilliseconds(1500))
         Return 0
+    End Function
+
+    Private Function CelleHex() As String
+        Dim s As New StringBuilder
+        For r As Integer = 1 To 15
+            For c As Integer = 1 To 20
+                s.Append(H(mappa(r, c), 2))
+            Next
+        Next
+        Return s.ToString
+    End Function
+
+    Private Function SempliceHex() As String
+        Dim s As New StringBuilder
+        For Each v As Integer In semplice
+            s.Append(H(v, 2))
+        Next
+        Return s.ToString
+    End Function
+
+    Private Function Comprimi(ByVal celle As String) As String
+        Dim s As New StringBuilder
+        Dim runs As Integer = 0
+        Dim i As Integer = 0
+        While i < celle.Length
+            Dim k As Integer = 1
+            While k < 255 AndAlso i + 2 * k < celle.Length AndAlso celle.Substring(i + 2 * k, 2) = celle.Substring(i, 2)
+                k += 1
+            End While
+            s.Append(H(k, 2)).Append(celle.Substring(i, 2))
+            runs += 1
+            i += 2 * k
+        End While
+        Return H(runs, 4) & s.ToString
+    End Function
+
+    ''' <summary>Expands the runs that start the data; pos is left on what follows them (1-based).</summary>
+    Private Function Espandi(ByVal dati As String, ByRef pos As Integer) As String
+        Dim s As New StringBuilder
+        Dim runs As Integer = Convert.ToInt32(Mid(dati, 1, 4), 16)
+        pos = 5
+        For i As Integer = 1 To runs
+            s.Insert(s.Length, Mid(dati, pos + 2, 2), Convert.ToInt32(Mid(dati, pos, 2), 16))
+            pos += 4
+        Next
+        Return s.ToString
+    End Function
+
+    ''' <summary>The map cell nearest to the given rpm and petrol injection time.</summary>
+    Private Function CellaAttuale() As Integer
+        Dim r As Integer = 1
+        For i As Integer = 1 To 15
+            If Math.Abs(RigheGiri(i) - giri) < Math.Abs(RigheGiri(r) - giri) Then r = i
+        Next
+        Dim c As Integer = 1
+        For i As Integer = 1 To 20
+            If Math.Abs(ColonneTempo(i) - tempoBenzina) < Math.Abs(ColonneTempo(c) - tempoBenzina) Then c = i
+        Next
+        Return mappa(r, c)
     End Function
 
     Private Function Data(ByVal d As DateTime) As String
@@ -352,8 +443,13 @@ Module Centralina
                 Dim t As Double = (DateTime.Now - inizio).TotalSeconds
                 giriPrima = giri
                 ' Idle at 850 rpm, then up towards 3000 and back, every 40 seconds.
-                giri = 850 + 1100 * (1 - Math.Cos(2 * Math.PI * t / 40)) + rnd.Next(-20, 21)
-                tempoBenzina = 2.2 + giri / 1000 * 0.8 + rnd.NextDouble * 0.1
+                If giriFissi > 0 Then
+                    giri = giriFissi + rnd.Next(-10, 11)
+                Else
+                    giri = 850 + 1100 * (1 - Math.Cos(2 * Math.PI * t / 40)) + rnd.Next(-20, 21)
+                End If
+                tempoBenzina = 2.2 + giri / 1000 * 0.8 + rnd.NextDouble * 0.02
+                If stato = 1 Then tempoBenzina *= 1 + (CorrezioneNecessaria - CellaAttuale()) / 100
                 If temperatura < 88 Then temperatura += 0.05
                 If DateTime.Now >= commutaAlle Then
                     stato = statoRichiesto
