@@ -280,7 +280,7 @@ Partial Public Class FrmMain
     End Sub
 
     Private Sub MenuGrafico_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuGrafico.Click
-
+        ShowForm(4, True)
     End Sub
 
     Private Sub MenuCalibra_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuCalibra.Click

@@ -400,7 +400,7 @@ Partial Class FrmMain
         '
         'MenuGrafico
         '
-        Me.MenuGrafico.Enabled = False
+        Me.MenuGrafico.Enabled = True
         Me.MenuGrafico.Index = 3
         Me.MenuGrafico.Text = "Grafico"
         '

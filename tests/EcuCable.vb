@@ -26,9 +26,12 @@ Public Class EcuCable
         Pegasus.Librearia.ScriviStringaRegistroStr(Pegasus.Librearia.cRegistroStr, "Porta", Porta.ToString)
     End Sub
 
-    ''' <summary>A CElios polling the stand-in, once connected and the unit's parameters read.</summary>
-    Public Function Collega() As Pegasus.CElios
-        Dim elios As New Pegasus.CElios
+    ''' <summary>
+    ''' A CElios (a new one, or the one given, such as the main window's that the forms use)
+    ''' polling the stand-in, once connected and the unit's parameters read.
+    ''' </summary>
+    Public Function Collega(Optional ByVal elios As Pegasus.CElios = Nothing) As Pegasus.CElios
+        If elios Is Nothing Then elios = New Pegasus.CElios
         elios.StarTimer()
         Attendi(Function() elios.GetSerialPort = Porta AndAlso elios.stSETTpSensTemp > 0 AndAlso elios.stFlagShow)
         Return elios
