@@ -117,6 +117,8 @@ Public Class CElios
     Private ultimaRichiestaAlle As DateTime = DateTime.MinValue
     Private errOnComm As Integer
     Private parametriLetti As Boolean
+    Private attesaRisposta As String = ""
+    Private hardwareBoot As String = ""
     Private stSETTipoSensoreTemperaturaGas As Integer
     Private tickBenzina, tickGpl, tickParziale As Long
 
@@ -274,15 +276,15 @@ Public Class CElios
     Private Sub Ser_EvFineMessaggio(ByVal msg As String) Handles Ser.EvFineMessaggio
         ' The last character is the frame's checksum.
         Dim corpo As String = Mid(msg, 1, Len(msg) - 1)
-        If Len(msg) < 5 OrElse Ser.CalcCheckSum(corpo) <> Right(msg, 1) Then
-            If Mid(msg, 1, 4) = "1WF0" Then stBootloader = True
-            Return
-        End If
+        If Len(msg) < 5 OrElse Ser.CalcCheckSum(corpo) <> Right(msg, 1) Then Return
         Dim r As New LettoreHex(Mid(corpo, 5))
         If Mid(corpo, 2, 3) = Mid(ultimaRichiesta, 2, 3) Then ultimaRichiesta = ""
+        If Mid(corpo, 1, 4) = attesaRisposta Then attesaRisposta = ""
         Try
             Select Case Mid(corpo, 1, 4)
-                Case "1WF0" : stBootloader = True
+                Case "1WF0"
+                    stBootloader = True
+                    AttesaBoot = False
                 Case "1R01" : LeggiValori(r)
                 Case "1R02"
                     For Each inj As CIniettore In Iniettori
@@ -306,6 +308,19 @@ Public Class CElios
                 Case "1R40" : CaricaMappa(Mid(corpo, 5, 600), New LettoreHex(Mid(corpo, 605)))
                 Case "1R41" : CaricaMappa(Espandi(r), r)
                 Case "1W40", "1W41" : AttesaMappa = False
+                Case "1R30"
+                    stStrError = Mid(corpo, 5)
+                    AttesaErrori = False
+                Case "1W30" : AttesaErrori = False
+                Case "1W50" : AbilitaIniettore = False
+                Case "1W60" : AttesaCal = False
+                Case "1W61" : AttesaStopCal = False
+                Case "1R70"
+                    stOBDNumErrors = r.Num(2)
+                    For i As Integer = 0 To 5
+                        stOBDDTC(i) = r.Num(2)
+                    Next
+                Case "1W81" : hardwareBoot = Mid(corpo, 5, 8) : AttesaFirmware = False
                 Case "1W10" : AttesaWriteSetting = False
                 Case "1W20"
                     errOnComm = r.Num(1)
@@ -598,54 +613,157 @@ Public Class CElios
 
 #End Region
 
+#Region " Diagnosi "
+
+    ''' <summary>Asks for the unit's error records; AttesaErrori stays True until stStrError holds them.</summary>
     Public Sub LeggiErrori()
+        Invia("0R30")
     End Sub
 
     Public Sub CancellaErrori()
+        Invia("0W30")
     End Sub
 
+    ''' <summary>Turns injector index on or off; AbilitaIniettore stays True until the unit confirms.</summary>
     Public Sub ChangeEnable(ByVal index As Integer)
+        Invia("0W50" & Hx(index, 1))
     End Sub
 
     Public Sub SettaIniettore(ByVal numero As Integer, ByVal speedUp As Decimal, ByVal dutyCycle As Integer, ByVal delta As Integer, ByVal speedUpPwm As Integer, ByVal dutySpeedUp As Integer)
+        Invia("0W51" & Hx(numero, 2) & Hx(CLng(speedUp * 100), 4) & Hx(dutyCycle, 4) & Hx(delta, 4) & Hx(speedUpPwm, 4) & Hx(dutySpeedUp, 4))
     End Sub
 
     Public Sub SetRangeElettrovalvole(ByVal minimo As Integer, ByVal massimo As Integer)
+        Invia("0W52" & Hx(minimo, 4) & Hx(massimo, 4))
     End Sub
 
+#End Region
+
+#Region " Calibrazione "
+
+    ''' <summary>
+    ''' Starts a calibration: tipo 0 idle, 1 at 3000 rpm, 2 both; secondi for each measure; corr 0
+    ''' from a clear map, 1 from the current map, 2 from the start value. AttesaCal stays True until
+    ''' the unit confirms; stAvanzCalibr then counts the seconds to the end.
+    ''' </summary>
     Public Sub AvviaCalibrazione(ByVal tipo As Integer, ByVal secondi As Integer, ByVal corr As Integer, ByVal start As Integer)
+        Invia("0W60" & Hx(tipo, 1) & Hx(secondi, 2) & Hx(corr, 1) & Hx(start, 2))
     End Sub
 
     Public Sub StopCalibrazione()
+        Invia("0W61")
     End Sub
 
+#End Region
+
+#Region " OBD "
+
+    ''' <summary>Asks for the car's stored trouble codes (stOBDNumErrors and three in stOBDDTC).</summary>
     Public Sub OBDReadErrors()
+        Invia("0R70")
     End Sub
 
     Public Sub OBDResetErrors()
+        Invia("0W70")
     End Sub
 
+    ''' <summary>Passes a raw frame to the car's bus through the unit.</summary>
     Public Sub OBDSendMessage(ByVal message As String)
+        Invia("0W71" & message)
     End Sub
 
+#End Region
+
+#Region " Contatori "
+
+    ''' <summary>Asks for the calibrations (number, first and last date) and the usage counters.</summary>
     Public Sub LeggiNumCalibr()
+        Invia("0R03")
     End Sub
 
     Public Sub ResetParziale()
+        Invia("0W03")
     End Sub
 
+#End Region
+
+#Region " Firmware e manutenzione "
+
+    ''' <summary>Puts the unit in its bootloader; AttesaBoot stays True until it answers from there.</summary>
     Public Sub RunBootloader()
+        Invia("0W80")
     End Sub
 
+    ''' <summary>Asks the bootloader to take a firmware; AttesaFirmware stays True until it is ready.</summary>
     Public Sub InvioFirmware()
+        Invia("0W81")
     End Sub
 
+    ''' <summary>
+    ''' Sends a firmware (an S19 file, or an .fmw: a resources file holding HWCompatibility, the
+    ''' hardware it fits, and the S19 lines, each encrypted, as CommonLib.CreaFileFirmware writes
+    ''' it) record by record to the bootloader. True when the unit took them all and starts it.
+    ''' </summary>
     Public Function AggiornaFirmware(ByVal fileName As String) As Boolean
+        Dim righe As New List(Of String)
+        Try
+            If LCase(IO.Path.GetExtension(fileName)) = ".fmw" Then
+                Dim voci As New Dictionary(Of String, String)
+                Using rr As New Resources.ResourceReader(fileName)
+                    For Each voce As DictionaryEntry In rr
+                        voci(CStr(voce.Key)) = CStr(voce.Value)
+                    Next
+                End Using
+                Dim compat() As String = voci("HWCompatibility").Split("-"c)
+                If Array.IndexOf(compat, hardwareBoot, 1) < 0 Then
+                    MsgBox(CText("Firmware non compatibile con questa centralina"), MsgBoxStyle.Exclamation)
+                    Return False
+                End If
+                For i As Integer = 1 To CInt(voci("LineNumber")) - 1
+                    righe.Add(DecryptaString(voci("Line" & i), CInt(compat(0))))
+                Next
+            Else
+                righe.AddRange(IO.File.ReadAllLines(fileName))
+            End If
+        Catch ex As Exception
+            MsgBox(CText("File non valido") & ": " & ex.Message, MsgBoxStyle.Exclamation)
+            Return False
+        End Try
+        For Each riga As String In righe
+            If riga.Trim = "" Then Continue For
+            If Not Scambia("0W82" & riga.Trim, "1W82") Then Return False
+        Next
+        Return Scambia("0W83", "1W83")
     End Function
 
+    ''' <summary>Sends a request and waits for its answer, three times at most.</summary>
+    Private Function Scambia(ByVal richiesta As String, ByVal risposta As String) As Boolean
+        For tentativo As Integer = 1 To 3
+            attesaRisposta = risposta
+            Invia(richiesta)
+            Dim limite As DateTime = Now.AddSeconds(2)
+            While attesaRisposta <> "" AndAlso Now < limite
+                Threading.Thread.Sleep(5)
+            End While
+            If attesaRisposta = "" Then Return True
+        Next
+        Return False
+    End Function
+
+    ''' <summary>Sets the factory parameters in the unit, which then starts again.</summary>
     Public Sub ResettaECU()
+        Invia("0W90")
     End Sub
 
+    ''' <summary>Clears everything the unit keeps (map, parameters, counters), which then starts again.</summary>
     Public Sub FormattaECU()
+        Invia("0W91")
     End Sub
+
+    ''' <summary>Gives the unit a new serial number: hardware (8 characters) and unit number.</summary>
+    Public Sub ScriviSeriale(ByVal hardware As String, ByVal numero As Long)
+        Invia("0W92" & Left(hardware & Space(8), 8) & Hx(numero, 8))
+    End Sub
+
+#End Region
 End Class

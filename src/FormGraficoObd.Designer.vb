@@ -16,9 +16,31 @@ Partial Class FormGraficoObd
 
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        components = New System.ComponentModel.Container
+        Me.PicObd = New System.Windows.Forms.PictureBox
+        CType(Me.PicObd, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'PicObd
+        '
+        Me.PicObd.BackColor = System.Drawing.Color.White
+        Me.PicObd.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.PicObd.Location = New System.Drawing.Point(0, 0)
+        Me.PicObd.Name = "PicObd"
+        Me.PicObd.Size = New System.Drawing.Size(569, 344)
+        Me.PicObd.TabIndex = 0
+        Me.PicObd.TabStop = False
+        '
+        'FormGraficoObd
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(569, 344)
+        Me.Controls.Add(Me.PicObd)
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
+        Me.Name = "FormGraficoObd"
         Me.Text = "FormGraficoObd"
+        CType(Me.PicObd, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
     End Sub
-
+    Friend WithEvents PicObd As System.Windows.Forms.PictureBox
 End Class

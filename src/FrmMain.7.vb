@@ -235,7 +235,7 @@ Partial Public Class FrmMain
     End Sub
 
     Private Sub MenuItem25_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem25.Click
-
+        FrmTestaIniettori.ShowDialog()
     End Sub
 
     Private Sub Label6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LbUscita.Click

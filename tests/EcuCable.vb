@@ -10,6 +10,7 @@ Public Class EcuCable
 
     Public Const Porta As Integer = 7
     Private ReadOnly socat, ecu As Process
+    Private collegato As Pegasus.CElios
 
     Public Sub New(ParamArray opzioni() As String)
         TestEnv.LoadTexts()
@@ -32,6 +33,7 @@ Public Class EcuCable
     ''' </summary>
     Public Function Collega(Optional ByVal elios As Pegasus.CElios = Nothing) As Pegasus.CElios
         If elios Is Nothing Then elios = New Pegasus.CElios
+        collegato = elios
         elios.StarTimer()
         Attendi(Function() elios.GetSerialPort = Porta AndAlso elios.stSETTpSensTemp > 0 AndAlso elios.stFlagShow)
         Return elios
@@ -54,6 +56,10 @@ Public Class EcuCable
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
+        If collegato IsNot Nothing Then
+            collegato.StopTimer()
+            collegato.Disconnect()
+        End If
         For Each p As Process In {ecu, socat}
             Try
                 p.Kill()

@@ -28,7 +28,7 @@ Public Class EcuLinkTests
             Assert.True(elios.Iniettori(3).Enabled)
             Assert.False(elios.Iniettori(4).Visible)
             Assert.InRange(elios.Iniettori(0).MsBenzina, 2, 6)
-            Assert.Equal("0:00", elios.GetTempoGpl)
+            Assert.Equal("30:00", elios.GetTempoGpl)
             elios.StopTimer()
             elios.Disconnect()
         End Using

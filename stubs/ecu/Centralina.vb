@@ -41,6 +41,27 @@
 '   0R41, 0W41 + data -> 1R41 + data, 1W41: the same in the compressed frame, where the cells are
 '                   the number of runs (4) then, for each run of equal cells, its length (2) and
 '                   the cell (2s); the simple map follows as in 0R40
+'   0R30            errors held -> 1R30 count(2) then for each its type(2) and value(8)
+'   0W30            errors cleared -> 1W30
+'   0W03            partial counter cleared -> 1W03
+'   0W50 + injector(1)      the injector turned off, or on again -> 1W50
+'   0W51 + injector(2) speed-up (1/100)(4) duty(4) delta(4) speed-up PWM(4) duty speed-up(4)
+'                   the injector's test parameters -> 1W51
+'   0W52 + minimum(4) maximum(4)   the solenoid valves' current range -> 1W52
+'   0W60 + kind(1: 0 idle, 1 3000 rpm, 2 both) seconds(2) start from(1: 0 clear map, 1 this map,
+'                   2 the start value) start value(2s) -> 1W60; the calibration then advances a
+'                   step a second to 4 x seconds + 11, when the map holds what it measured
+'   0W61            calibration stopped -> 1W61
+'   0R70            the car's trouble codes -> 1R70 count(2) then three codes of two bytes (2 each)
+'   0W70            the car's trouble codes cleared -> 1W70
+'   0W71 + frame    the frame is passed to the car's bus; the answer comes back as 1W71 + frame
+'   0W80            the unit goes to its bootloader, which answers every request with 1WF0 but:
+'     0W81          ready to take a firmware -> 1W81 hardware(8 chars)
+'     0W82 + record an S19 record, taken when its checksum is right -> 1W82 records taken(4)
+'     0W83          the firmware taken is started -> 1W83, then the start-up frame
+'   0W90            factory parameters -> 1W90, then the unit starts again
+'   0W91            everything kept is cleared (format) -> 1W91, then the unit starts again
+'   0W92 + hardware(8 chars) unit number(8)   a new serial number -> 1W92, then it starts again
 ' On gas the engine's own control unit corrects the petrol injection time by the mixture error:
 ' the correction this engine needs on gas (12 %) less the map cell at the current rpm and time.
 Imports System.Text
@@ -69,9 +90,17 @@ Module Centralina
     ReadOnly Ntc47() As Integer = {961, 939, 911, 876, 835, 787, 734, 676, 615, 552, 491, 432, 378, 327, 282, 243, 208, 178, 152, 130, 112, 96, 82, 71, 61, 53, 46, 40, 35, 31, 27, 24, 21, 19, 17, 15, 13, 12, 11}
     ReadOnly Ntc10() As Integer = {993, 967, 926, 865, 780, 679, 568, 458, 358, 274, 207, 156, 117, 88, 67, 51, 39, 31}
 
-    ReadOnly Firmware() As Integer = {1, 3, 5}
-    Const Hardware As String = "07100002"
-    Const NumeroUnita As Long = &H12345
+    Private ReadOnly firmware() As Integer = {1, 3, 5}
+    Private hardware As String = "07100002"
+    Private numeroUnita As Long = &H12345
+    Private riavvia As Boolean
+    Private recordFirmware As Integer
+    Private versioneNuova() As Integer
+    Private calibraFinoA, calibraPasso As Integer
+    Private calibraDa As DateTime
+    Private ReadOnly codiciObd As New List(Of Integer) From {&H171, &H300}
+    Private ReadOnly provaIniettore(5) As Integer
+    Private rangeElettrovalvole() As Integer = {0, 255}
 
     Private ReadOnly blocco As New Object
     Private uscita As Stream
@@ -115,18 +144,19 @@ Module Centralina
             Console.Error.WriteLine("usage: EcuStandIn.exe --port PATH [--bootloader] [--no-injector-type]")
             Environment.Exit(2)
         End If
-        ' Factory parameters: switch to gas above 35 degrees, NTC 4.7 engine sensor, LPG feed.
-        parametri(P_TemperMin) = 35
-        parametri(P_TipoInniettore) = tipoIniettore
-        parametri(P_SensoreTemperatura) = 1
-        parametri(P_LedSet) = 1
-        parametri(P_StrategiaAcc) = 150
-        parametri(P_TipoSensoreTemperaturaGas) = 1
+        tipoIniettoreIniziale = tipoIniettore
         For i As Integer = 0 To NumIniettori - 1
             fitted(i) = i < 4
             abilitato(i) = fitted(i)
         Next
-        errori.Add(New Integer() {4, 1180})
+        Fabbrica()
+        ' A unit with a past: 12 hours on petrol, 30 on gas, 2 h 30 since the partial was cleared.
+        tickBenzina = 12L * 3600 * TickXSec
+        tickGpl = 30L * 3600 * TickXSec
+        tickParziale = 150L * 60 * TickXSec
+        tickVita = tickBenzina + tickGpl
+        errori.Add(New Integer() {3, 180})
+        errori.Add(New Integer() {11, 560})
         Avvia()
 
         Dim ingresso As New FileStream(porta, FileMode.Open, FileAccess.Read, FileShare.ReadWrite, 1)
@@ -159,6 +189,19 @@ Module Centralina
         Loop
     End Sub
 
+    Private tipoIniettoreIniziale As Integer
+
+    ''' <summary>Factory parameters: switch to gas above 35 degrees, NTC 4.7 engine sensor, LPG feed.</summary>
+    Private Sub Fabbrica()
+        Array.Clear(parametri, 0, parametri.Length)
+        parametri(P_TemperMin) = 35
+        parametri(P_TipoInniettore) = tipoIniettoreIniziale
+        parametri(P_SensoreTemperatura) = 1
+        parametri(P_LedSet) = 1
+        parametri(P_StrategiaAcc) = 150
+        parametri(P_TipoSensoreTemperaturaGas) = 1
+    End Sub
+
     ''' <summary>What a start of the unit resets.</summary>
     Private Sub Avvia()
         inizio = DateTime.Now
@@ -166,12 +209,14 @@ Module Centralina
         statoRichiesto = 0
         commutaAlle = DateTime.MaxValue
         motivo = 0
+        calibraFinoA = 0
+        calibraPasso = 0
         If temperatura = 0 Then temperatura = 25
         If livello = 0 Then livello = 700
     End Sub
 
     Private Function Identita() As String
-        Return H(TickXSec, 4) & H(Firmware(0), 2) & H(Firmware(1), 2) & H(Firmware(2), 2) & Hardware & H(NumeroUnita, 8)
+        Return H(TickXSec, 4) & H(firmware(0), 2) & H(firmware(1), 2) & H(firmware(2), 2) & hardware & H(numeroUnita, 8)
     End Function
 
     ''' <summary>Upper-case hex of the given width; negative values in two's complement.</summary>
@@ -228,6 +273,11 @@ Module Centralina
                         SyncLock blocco
                             Dim risposta As String = Rispondi(testo.Substring(0, testo.Length - 1))
                             If risposta IsNot Nothing AndAlso Not muto Then Invia(risposta)
+                            If riavvia Then
+                                riavvia = False
+                                Avvia()
+                                Invia("1R00" & Identita())
+                            End If
                         End SyncLock
                     End If
                 ElseIf dentro Then
@@ -241,7 +291,7 @@ Module Centralina
         If richiesta.Length < 4 OrElse richiesta(0) <> "0"c Then Return Nothing
         Dim comando As String = richiesta.Substring(1, 3)
         Dim dati As String = richiesta.Substring(4)
-        If bootloader Then Return "1WF0"
+        If bootloader Then Return RispondiBootloader(comando, dati)
         Select Case comando
             Case "R00" : Return "1R00" & Identita()
             Case "R01" : Return "1R01" & ValoriLive()
@@ -282,11 +332,159 @@ Module Centralina
                     semplice(k) = Leggi(dati, pos + k * 2, 2)
                 Next
                 Return "1" & comando
+            Case "R30"
+                Dim s As New StringBuilder("1R30" & H(errori.Count, 2))
+                For Each e As Integer() In errori
+                    s.Append(H(e(0), 2)).Append(H(e(1), 8))
+                Next
+                Return s.ToString
+            Case "W30"
+                errori.Clear()
+                Return "1W30"
+            Case "W03"
+                tickParziale = 0
+                Return "1W03"
+            Case "W50"
+                Dim i As Integer = Leggi(dati, 1, 1)
+                If fitted(i) Then abilitato(i) = Not abilitato(i)
+                Return "1W50"
+            Case "W51"
+                provaIniettore(0) = Leggi(dati, 1, 2)
+                For k As Integer = 1 To 5
+                    provaIniettore(k) = Leggi(dati, k * 4 - 1, 4)
+                Next
+                Return "1W51"
+            Case "W52"
+                rangeElettrovalvole = {Leggi(dati, 1, 4), Leggi(dati, 5, 4)}
+                Return "1W52"
+            Case "W60"
+                Dim secondi As Integer = Leggi(dati, 2, 2)
+                calibraFinoA = 4 * secondi + 11
+                calibraPasso = 0
+                calibraDa = DateTime.Now
+                ' The measures start from a clear map, from the map held, or from the start value.
+                Dim partenza As Integer = Leggi(dati, 4, 1)
+                For r As Integer = 1 To 15
+                    For c As Integer = 1 To 20
+                        If partenza = 0 Then mappa(r, c) = 0
+                        If partenza = 2 Then mappa(r, c) = Leggi(dati, 5, 2)
+                    Next
+                Next
+                Return "1W60"
+            Case "W61"
+                calibraFinoA = 0
+                Return "1W61"
+            Case "R70"
+                Dim s As New StringBuilder("1R70" & H(codiciObd.Count, 2))
+                For k As Integer = 0 To 2
+                    s.Append(H(If(k < codiciObd.Count, codiciObd(k), 0), 4))
+                Next
+                Return s.ToString
+            Case "W70"
+                codiciObd.Clear()
+                Return "1W70"
+            Case "W71" : Return "1W71" & RispostaObd(dati)
+            Case "W80"
+                bootloader = True
+                Return "1WF0"
+            Case "W90"
+                Fabbrica()
+                riavvia = True
+                Return "1W90"
+            Case "W91"
+                Array.Clear(parametri, 0, parametri.Length)
+                Array.Clear(mappa, 0, mappa.Length)
+                Array.Clear(semplice, 0, semplice.Length)
+                tickBenzina = 0 : tickGpl = 0 : tickParziale = 0 : tickVita = 0
+                calibrazioni = 0 : primaCalibr = DateTime.MinValue : ultimaCalibr = DateTime.MinValue
+                errori.Clear()
+                riavvia = True
+                Return "1W91"
+            Case "W92"
+                If dati.Length < 16 Then Return Nothing
+                hardware = dati.Substring(0, 8)
+                numeroUnita = Convert.ToInt64(dati.Substring(8, 8), 16)
+                riavvia = True
+                Return "1W92"
             Case "W20"
                 If dati.Length < 3 Then Return Nothing
                 Return "1W20" & H(Commuta(Leggi(dati, 1, 2), dati(2) = "1"c), 1)
         End Select
         Return Nothing
+    End Function
+
+    ''' <summary>The bootloader: it takes a firmware as S19 records and then starts it.</summary>
+    Private Function RispondiBootloader(ByVal comando As String, ByVal dati As String) As String
+        Select Case comando
+            Case "W81"
+                recordFirmware = 0
+                Return "1W81" & hardware
+            Case "W82"
+                ' An S19 record: type, length, address, data, and a checksum that makes the bytes
+                ' from the length on sum to FF.
+                If dati.Length < 10 OrElse dati(0) <> "S"c Then Return Nothing
+                Dim somma As Integer = 0
+                For k As Integer = 2 To dati.Length - 2 Step 2
+                    somma += Convert.ToInt32(dati.Substring(k, 2), 16)
+                Next
+                If (somma And &HFF) <> &HFF Then Return Nothing
+                If dati(1) = "0"c Then
+                    ' The header's text, after its address, names the version: "1.3.6".
+                    Dim testo As String = ""
+                    For k As Integer = 8 To dati.Length - 4 Step 2
+                        testo &= Chr(Convert.ToInt32(dati.Substring(k, 2), 16))
+                    Next
+                    Dim v() As String = testo.Trim.Split("."c)
+                    If v.Length = 3 AndAlso Array.TrueForAll(v, Function(x) IsNumeric(x)) Then versioneNuova = {CInt(v(0)), CInt(v(1)), CInt(v(2))}
+                End If
+                recordFirmware += 1
+                Return "1W82" & H(recordFirmware, 4)
+            Case "W83"
+                If recordFirmware = 0 Then Return Nothing
+                If versioneNuova IsNot Nothing Then versioneNuova.CopyTo(firmware, 0)
+                bootloader = False
+                riavvia = True
+                Return "1W83"
+        End Select
+        Return "1WF0"
+    End Function
+
+    ''' <summary>
+    ''' The car's answer to an OBD request, in the request's framing (K-line: header C0 + length,
+    ''' 33, F1, data, checksum; CAN: length, data, padding 55): mode 01 (coolant temperature, fuel
+    ''' trims, MIL and count), mode 03 (stored codes) and mode 04 (clear).
+    ''' </summary>
+    Private Function RispostaObd(ByVal frame As String) As String
+        Dim kline As Boolean = frame.Length >= 2 AndAlso Convert.ToInt32(frame.Substring(0, 2), 16) >= &HC0
+        Dim richiesta As String = If(kline, frame.Substring(6, frame.Length - 8), frame.Substring(2, CInt(frame.Substring(0, 2)) * 2))
+        Dim risposta As String = ""
+        Select Case richiesta.Substring(0, 2)
+            Case "01"
+                Dim pid As String = richiesta.Substring(2, 2)
+                risposta = "41" & pid
+                Select Case pid
+                    Case "01" : risposta &= H(codiciObd.Count Or If(codiciObd.Count > 0, &H80, 0), 2) & "000000"
+                    Case "05" : risposta &= H(CLng(temperatura) + 40, 2)
+                    Case "06", "08" : risposta &= H(CLng(If(pid = "06", trim1, trim2) * 1.28 + 128), 2)
+                    Case "07", "09" : risposta &= H(CLng(If(pid = "07", trimL1, trimL2) * 1.28 + 128), 2)
+                    Case Else : risposta &= H(CLng(giri / 40), 2)
+                End Select
+            Case "03"
+                risposta = "43"
+                For Each c As Integer In codiciObd
+                    risposta &= H(c, 4)
+                Next
+            Case "04"
+                codiciObd.Clear()
+                risposta = "44"
+        End Select
+        If Not kline Then Return H(risposta.Length \ 2, 2) & risposta.PadRight(14, "5"c)
+        risposta = H(&H80 + risposta.Length \ 2, 2) & "F111" & risposta
+        Dim somma As Integer = 0
+        For k As Integer = 0 To risposta.Length - 2 Step 2
+            somma += Convert.ToInt32(risposta.Substring(k, 2), 16)
+        Next
+        Return risposta & H(somma, 2)
     End Function
 
     ''' <summary>Asks for a fuel; the answer is 0 when the switch will happen, else the reason why not.</summary>
@@ -349,6 +547,29 @@ Module Centralina
         Return s.ToString
     End Function
 
+    ''' <summary>What a calibration measures: the correction the engine needs on gas, reached step by step.</summary>
+    Private Function CorrezioneMisurata() As Integer
+        Return CorrezioneNecessaria * Math.Min(calibraPasso, calibraFinoA - 11) \ Math.Max(calibraFinoA - 11, 1)
+    End Function
+
+    ''' <summary>
+    ''' A step a second; at the end the map holds the correction measured, and the calibration is
+    ''' counted with its date.
+    ''' </summary>
+    Private Sub Calibra()
+        calibraPasso = Math.Min(CInt(Math.Floor((DateTime.Now - calibraDa).TotalSeconds)), calibraFinoA)
+        If calibraPasso < calibraFinoA Then Return
+        For r As Integer = 1 To 15
+            For c As Integer = 1 To 20
+                mappa(r, c) = CorrezioneNecessaria
+            Next
+        Next
+        calibrazioni += 1
+        If primaCalibr = DateTime.MinValue Then primaCalibr = DateTime.Today
+        ultimaCalibr = DateTime.Today
+        calibraFinoA = 0
+    End Sub
+
     ''' <summary>The map cell nearest to the given rpm and petrol injection time.</summary>
     Private Function CellaAttuale() As Integer
         Dim r As Integer = 1
@@ -389,8 +610,7 @@ Module Centralina
         s.Append(H(AdcTemperatura(15 + (temperatura - 25) * 0.3, parametri(P_TipoSensoreTemperaturaGas)), 4))
         s.Append(H(stato, 2))
         s.Append(If(statoRichiesto <> stato, "1", "0")).Append(H(motivo, 1))
-        Dim codiciObd As Integer = 1
-        s.Append("1").Append(H(1, 2)).Append(If(codiciObd > 0, "1", "0"))
+        s.Append("1").Append(H(1, 2)).Append(If(codiciObd.Count > 0, "1", "0"))
         s.Append(If(giri > 0, "1", "0")).Append("0")
         s.Append(H(errori.Count, 2))
         s.Append(If(parametri(P_LedSet) <> 0, "1", "0"))
@@ -405,8 +625,10 @@ Module Centralina
         s.Append(H(led, 2))
         s.Append(H(trim1, 2)).Append(H(trim2, 2)).Append(H(trimL1, 2)).Append(H(trimL2, 2))
         s.Append(H(CLng(tempoBenzina * 100), 4))
-        s.Append(H(If(stato = 1, 0, 25), 2)).Append(H(If(stato = 1, 30, 0), 2))
-        s.Append(H(0, 2)).Append(H(0, 2))
+        ' The solenoid valves draw their current (kept within the range set) on their own fuel.
+        Dim corrente As Integer = Math.Max(rangeElettrovalvole(0), Math.Min(rangeElettrovalvole(1), 420)) \ 14
+        s.Append(H(If(stato = 1, 0, corrente), 2)).Append(H(If(stato = 1, corrente, 0), 2))
+        s.Append(H(calibraPasso, 2)).Append(H(If(calibraFinoA > 0, CorrezioneMisurata(), 0), 2))
         Return s.ToString
     End Function
 
@@ -451,6 +673,7 @@ Module Centralina
                 tempoBenzina = 2.2 + giri / 1000 * 0.8 + rnd.NextDouble * 0.02
                 If stato = 1 Then tempoBenzina *= 1 + (CorrezioneNecessaria - CellaAttuale()) / 100
                 If temperatura < 88 Then temperatura += 0.05
+                If calibraFinoA > 0 Then Calibra()
                 If DateTime.Now >= commutaAlle Then
                     stato = statoRichiesto
                     commutaAlle = DateTime.MaxValue
