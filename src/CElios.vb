@@ -160,6 +160,8 @@ Public Class CElios
 #Region " Collegamento "
 
     Public Sub StarTimer()
+        ' The pause is not silence of the unit.
+        Ser.ResetLastTime()
         TimerPoll.Start()
     End Sub
 

@@ -50,7 +50,8 @@
 '   0W52 + minimum(4) maximum(4)   the solenoid valves' current range -> 1W52
 '   0W60 + kind(1: 0 idle, 1 3000 rpm, 2 both) seconds(2) start from(1: 0 clear map, 1 this map,
 '                   2 the start value) start value(2s) -> 1W60; the calibration then advances a
-'                   step a second to 4 x seconds + 11, when the map holds what it measured
+'                   step a second to 4 x seconds + 11, when the map holds what it measured; while
+'                   it runs the unit sends its live values (1R01) unasked twice a second and at its end
 '   0W61            calibration stopped -> 1W61
 '   0R70            the car's trouble codes -> 1R70 count(2) then three codes of two bytes (2 each)
 '   0W70            the car's trouble codes cleared -> 1W70
@@ -673,7 +674,11 @@ Module Centralina
                 tempoBenzina = 2.2 + giri / 1000 * 0.8 + rnd.NextDouble * 0.02
                 If stato = 1 Then tempoBenzina *= 1 + (CorrezioneNecessaria - CellaAttuale()) / 100
                 If temperatura < 88 Then temperatura += 0.05
-                If calibraFinoA > 0 Then Calibra()
+                If calibraFinoA > 0 Then
+                    Calibra()
+                    ' A calibrating unit reports its progress unasked, twice a second.
+                    If (conta Mod 5 = 0 OrElse calibraFinoA = 0) AndAlso Not muto Then Invia("1R01" & ValoriLive())
+                End If
                 If DateTime.Now >= commutaAlle Then
                     stato = statoRichiesto
                     commutaAlle = DateTime.MaxValue
