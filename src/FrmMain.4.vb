@@ -760,9 +760,7 @@ Partial Public Class FrmMain
         For i As Integer = 0 To dir.Length - 1 Step 1
             ' Only files ending in .jpg, in any case, are used.
             If dir(i).ToLower.EndsWith(".jpg") Then
-                ' Mid is 1-based while LastIndexOf is 0-based, so +2 starts just after the last
-                ' backslash. The result is the file name with its extension.
-                Dim s1 As String = Mid(dir(i), dir(i).LastIndexOf("\") + 2)
+                Dim s1 As String = IO.Path.GetFileName(dir(i))
                 ' The brand is the file name without its extension, with the first letter in upper
                 ' case. For example, "fiat.jpg" gives "Fiat".
                 Dim marca As String = Mid(s1, 1, 1).ToUpper & Mid(s1, 2, s1.LastIndexOf(".") - 1)

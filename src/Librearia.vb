@@ -15,9 +15,9 @@ Module Librearia
     Public iRighe() As Integer = {0, 1000, 1500, 2000, 2500, 3000, 3500, 4000, 4500, 5000, 5500, 6000, 6500, 7000, 7500, 8000}
 
     Public Percorso As String = Application.StartupPath
-    Public FileArchvioInst As String = Percorso + "\Inst.mdb"
-    Public FileArchvio As String = Percorso & "\Arch0001.mdb"
-    Public PercorsoMarche As String = Percorso + "\Marche\"
+    Public FileArchvioInst As String = IO.Path.Combine(Percorso, "Inst.mdb")
+    Public FileArchvio As String = IO.Path.Combine(Percorso, "Arch0001.mdb")
+    Public PercorsoMarche As String = IO.Path.Combine(Percorso, "Marche") & IO.Path.DirectorySeparatorChar
 
     Public FrameWidth = 569
     Public FrameHeigth = 344
