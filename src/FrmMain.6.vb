@@ -647,7 +647,7 @@ Partial Public Class FrmMain
 		Me.Close()
 	End Sub
 
-	Private Sub MenuItem2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem2.Click
+	Private Sub MenuItem2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem2.Click, MenuPrint.Click
 		Dim tmpFrm As New FrmStampa()
 		tmpFrm.ShowDialog()
 	End Sub
