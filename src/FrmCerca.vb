@@ -31,15 +31,7 @@ Public Class FrmCerca
         Else
             db.DammiDTB(sql & " and Marca=? order by Modello,Descrizione", testo, testo, testo, marca)
         End If
-        grid.Rows.Count = 1
-        grid.Rows.Count = db.DTB.Rows.Count + 1
-        For r As Integer = 0 To db.DTB.Rows.Count - 1
-            For c As Integer = 0 To 4
-                grid(r + 1, c) = db.DTB.Rows(r).Item(c).ToString
-            Next
-        Next
-        ' No row is chosen until one is clicked.
-        grid.Row = 0
+        ElencaRighe(grid, db.DTB)
     End Sub
 
     Private Sub TxCerca_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxCerca.TextChanged

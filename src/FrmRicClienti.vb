@@ -30,15 +30,7 @@ Public Class FrmRicClienti
     Private Sub CaricaDati()
         Dim testo As String = "%" & TxCerca.Text.Trim & "%"
         db.DammiDTB("Select IdCliente,Cognome,Nome from Clienti where Cognome like ? or Nome like ? order by Cognome,Nome", testo, testo)
-        grid.Rows.Count = 1
-        grid.Rows.Count = db.DTB.Rows.Count + 1
-        For r As Integer = 0 To db.DTB.Rows.Count - 1
-            For c As Integer = 0 To 2
-                grid(r + 1, c) = db.DTB.Rows(r).Item(c).ToString
-            Next
-        Next
-        ' No row is chosen until one is clicked.
-        grid.Row = 0
+        ElencaRighe(grid, db.DTB)
     End Sub
 
     Private Sub TxCerca_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxCerca.TextChanged

@@ -104,6 +104,21 @@ Module Librearia
         CaricaGrid = False
     End Sub
 
+    ''' <summary>
+    ''' Lists the table's rows under the grid's header row, a field to a column from column 0, with
+    ''' no row chosen until one is clicked.
+    ''' </summary>
+    Public Sub ElencaRighe(ByVal grid As C1FlexGrid, ByVal dtb As DataTable)
+        grid.Rows.Count = 1
+        grid.Rows.Count = dtb.Rows.Count + 1
+        For r As Integer = 0 To dtb.Rows.Count - 1
+            For c As Integer = 0 To dtb.Columns.Count - 1
+                grid(r + 1, c) = dtb.Rows(r).Item(c).ToString
+            Next
+        Next
+        grid.Row = 0
+    End Sub
+
     Public Function CText(ByVal Testo As String) As String
         If IsNothing(CommonLib.LanguageSelected) Then Return ""
         ' "-" is returned as is, without translation.
