@@ -15,9 +15,9 @@ Module Librearia
     Public iRighe() As Integer = {0, 1000, 1500, 2000, 2500, 3000, 3500, 4000, 4500, 5000, 5500, 6000, 6500, 7000, 7500, 8000}
 
     Public Percorso As String = Application.StartupPath
-    Public FileArchvioInst As String = Percorso + "\Inst.mdb"
-    Public FileArchvio As String = Percorso & "\Arch0001.mdb"
-    Public PercorsoMarche As String = Percorso + "\Marche\"
+    Public FileArchvioInst As String = IO.Path.Combine(Percorso, "Inst.mdb")
+    Public FileArchvio As String = IO.Path.Combine(Percorso, "Arch0001.mdb")
+    Public PercorsoMarche As String = IO.Path.Combine(Percorso, "Marche") & IO.Path.DirectorySeparatorChar
 
     Public FrameWidth = 569
     Public FrameHeigth = 344
@@ -102,6 +102,21 @@ Module Librearia
         grid.Col = 0
         grid.Row = 0
         CaricaGrid = False
+    End Sub
+
+    ''' <summary>
+    ''' Lists the table's rows under the grid's header row, a field to a column from column 0, with
+    ''' no row chosen until one is clicked.
+    ''' </summary>
+    Public Sub ElencaRighe(ByVal grid As C1FlexGrid, ByVal dtb As DataTable)
+        grid.Rows.Count = 1
+        grid.Rows.Count = dtb.Rows.Count + 1
+        For r As Integer = 0 To dtb.Rows.Count - 1
+            For c As Integer = 0 To dtb.Columns.Count - 1
+                grid(r + 1, c) = dtb.Rows(r).Item(c).ToString
+            Next
+        Next
+        grid.Row = 0
     End Sub
 
     Public Function CText(ByVal Testo As String) As String

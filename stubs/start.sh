@@ -21,6 +21,8 @@ tail -n0 -F ecu-commands.txt 2>/dev/null | mono "$root/stubs/ecu/bin/Debug/net48
 pids="$pids $!"
 # The mail server stand-in: maps smtp.mail.example to this machine, stores mail in stubs/smtp/mail/.
 smtp_pid=$(bash "$root/stubs/smtp/start-smtp.sh")
+# File > Stampa previews on an installed printer: the PDF printer for CUPS, where it is installed.
+if command -v cupsd >/dev/null; then bash "$root/.ci/pdf-printer"; fi
 pids="$pids $smtp_pid"
 trap 'kill $pids 2>/dev/null' EXIT
 # The program looks for the unit on the port that last answered, kept in its registry (Mono keeps
