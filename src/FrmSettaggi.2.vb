@@ -81,6 +81,10 @@ Partial Public Class FrmSettaggi
 
     Public Sub ridisegna()
         CentraPanel(Panel2, Me)
+        ' Embedded again, the page comes back under Mono with PanelMain drawn over the tabs, whose
+        ' place in the order has not changed: moving them restacks them.
+        TabControl1.SendToBack()
+        TabControl1.BringToFront()
     End Sub
 
 #End Region
