@@ -170,8 +170,12 @@ Partial Public Class FrmMain
         SetupIniettori()
         SetupLivello()
         CaricaMenu()
+        ' The lists are filled again in the new language, which clears their choice: the open page
+        ' is kept first and its values shown again after.
+        MemorizzaDati()
         fMappa.Inizia()
         FSettaggi.Inizia()
+        FSettaggi.VisualizzaDati(PGAS)
 
         LbOpen.Text = CText("Invia Dati")
         LbSalva.Text = CText("Ricevi Dati")
