@@ -83,7 +83,6 @@ Module Centralina
     Const P_SVEnabled As Integer = 48
     Const P_Transitori As Integer = 63
     Const P_ContributoBenzina As Integer = 73
-    Const P_TipoAlimentazione As Integer = 80
     Const P_TipoSensoreTemperaturaGas As Integer = 81
     Const P_TipoSensorePressione As Integer = 82
 
