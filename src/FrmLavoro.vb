@@ -60,7 +60,7 @@ Public Class FrmLavoro
         LblFw.Text = FrmMain.elios.VersFirmware
         LblCalibrazioni.Text = FrmMain.elios.stCALNum
         If FrmMain.elios.stCALNum > 0 Then
-            LblDataPrima.Text = Format(FrmMain.elios.stCALFirstDD, "0#") & "/" & Format(FrmMain.elios.stCALFirstMM, "0#") & "/" & (FrmMain.elios.stCALFirstMM + 2000).ToString
+            LblDataPrima.Text = Format(FrmMain.elios.stCALFirstDD, "0#") & "/" & Format(FrmMain.elios.stCALFirstMM, "0#") & "/" & (FrmMain.elios.stCALFirstYY + 2000).ToString
             LblDataUltima.Text = Format(FrmMain.elios.stCALLastDD, "0#") & "/" & Format(FrmMain.elios.stCALLastMM, "0#") & "/" & (FrmMain.elios.stCALLastYY + 2000).ToString
         Else
             LblDataPrima.Text = ""

@@ -428,12 +428,13 @@ Partial Public Class FrmMain
             If r = 6 Then
                 CloseWindow = False
                 MenuSalva_Click(sender, e)
-                PGAS = New TGAS
+                If PGAS.Modificato Then Exit Sub
             ElseIf r = 2 Then
                 Exit Sub
             End If
 
         End If
+        PGAS = New TGAS
         OpenPgas = True
         ShowForm(0, False)
     End Sub

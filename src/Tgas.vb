@@ -156,7 +156,7 @@ Public Class TGAS
             trama.Polaris_Centralina = matToString(Polaris_Centralina)
             trama.Polaris_Inniettori = matToString(Polaris_Inniettori)
             trama.Polaris_Riduttore = matToString(Polaris_Riduttore)
-            IdCliente = 0
+            trama.IdCliente = IdCliente
             trama.DirettivaCEE = DirettivaCEE
             trama.NumCalibrazione = NumCalibrazione
             trama.Data1Calibrazione = Data1Calibrazione
@@ -427,6 +427,10 @@ Public Class TGAS
                 Last_Error = dbMap.Last_Error
                 Return False
             End If
+            If insert Then
+                dbMap.DammiDTB("select max(id) from Archivio")
+                id = dbMap.DTB.Rows(0)(0).ToString
+            End If
             Return True
         Catch ex As Exception
             Last_Error = ex.Message
@@ -439,7 +443,7 @@ Public Class TGAS
         ' Azzera does not touch MappaCalibr or MappaSemplice, and neither is read from Archivio,
         ' so both keep whatever they held before this call.
         Azzera()
-        PGAS.Modificato = False
+        Modificato = False
         Try
             Dim sql As String = "Select * from Archivio where id=" & cod.ToString
 

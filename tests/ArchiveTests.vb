@@ -45,9 +45,9 @@ Public Class ArchiveTests
         gas.KM = "120000"
         Assert.True(gas.SalvaDB(False), gas.Last_Error)
 
-        db.DammiDTB("Select id from Archivio")
         Dim back As New Pegasus.TGAS
-        Assert.True(back.CaricaDB(db.DTB.Rows.Cast(Of DataRow).Single()("id")), back.Last_Error)
+        ' The insert gave the record its row's id.
+        Assert.True(back.CaricaDB(gas.id), back.Last_Error)
         Assert.Equal("PUNTO", back.Modello)
         Assert.Equal("L'AUTO", back.Nota1)
         Assert.Equal("120000", back.KM)

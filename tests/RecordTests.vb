@@ -14,6 +14,7 @@ Public Class RecordTests
         gas.Modello = "PUNTO"
         gas.Targa = "AB123CD"
         gas.Descrizione = "1.2 8V"
+        gas.IdCliente = 4
         gas.Polaris_Centralina(3) = "PC3"
         gas.Mappa.Map(2, 5) = -7
         gas.Mappa.Map(15, 20) = 33
@@ -38,6 +39,8 @@ Public Class RecordTests
             Assert.Equal("PUNTO", back.Modello)
             Assert.Equal("AB123CD", back.Targa)
             Assert.Equal("1.2 8V", back.Descrizione)
+            Assert.Equal(4, back.IdCliente)
+            Assert.Equal(4, gas.IdCliente)
             Assert.Equal("PC3", back.Polaris_Centralina(3))
             Assert.Equal(-7, back.Mappa.Map(2, 5))
             Assert.Equal(33, back.Mappa.Map(15, 20))
