@@ -58,7 +58,7 @@ Public Class CElios
     Public stRPMPresent As Boolean
     Public stRPMSplit As Integer
     Public stNumErrori As Integer
-    Public stStrError As String = ""
+    Public stStrError As String
     Public stLedSet As Integer
     Public stADCLivello As Integer
     Public stIntegratoreBank1 As Integer

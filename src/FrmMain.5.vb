@@ -36,6 +36,8 @@ Partial Public Class FrmMain
                         MessageBox.Show(PGAS.Last_Error)
                     End If
                     OpenPgas = True
+                    fMappa.VisualizzaDati()
+                    FSettaggi.VisualizzaDati(PGAS)
                 End If
             End If
         End If
@@ -143,6 +145,12 @@ Partial Public Class FrmMain
             FlagCaricaMappa = False
         Else
             If Cursor = Cursors.WaitCursor Then Cursor = Cursors.Default
+        End If
+        ' Once the settings and map asked for by ReadSetting have arrived, both pages show them.
+        If FlagCaricaSetting And Not elios.AttesaSetting And Not elios.AttesaMappaRead Then
+            FlagCaricaSetting = False
+            fMappa.VisualizzaDati()
+            FSettaggi.VisualizzaDati(PGAS)
         End If
 
         ' The tick keeps firing while FrmConnect is modal. A later tick closes it once the port is

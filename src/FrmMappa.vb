@@ -184,7 +184,7 @@ Public Class FrmMappa
                 s = ""
                 For c As Integer = firstCol To lastCol
 
-                    s += Grid.Item(r, c) + Microsoft.VisualBasic.ControlChars.Tab
+                    s += Grid.Item(r, c) & Microsoft.VisualBasic.ControlChars.Tab
 
                 Next
                 ' Tolgo il tabulatore finale

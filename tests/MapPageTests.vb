@@ -91,4 +91,39 @@ Public Class MapPageTests
             f.Dispose()
         End Using
     End Sub
+
+    <Fact>
+    Public Sub SendDataAfterReceiveDataWritesBackWhatTheUnitHeld()
+        Using cavo As New EcuCable()
+            Dim main As Pegasus.FrmMain = Pegasus.My.MyProject.Forms.FrmMain
+            ' The window loads the texts again as at the program's start; the collection takes a key once.
+            CType(GetType(Pegasus.CommonLib).GetField("DescrCollection", BindingFlags.Static Or BindingFlags.NonPublic).GetValue(Nothing), Collection).Clear()
+            main.Show()
+            Dim elios As Pegasus.CElios = cavo.Collega(main.elios)
+            ' The unit holds other settings and another map than the pages show.
+            PGAS = New Pegasus.TGAS
+            PGAS.Settaggi.TipoInniettore = 3
+            PGAS.Mappa.Map(2, 5) = -7
+            elios.AttesaWriteSetting = True
+            elios.SetSetting()
+            EcuCable.Attendi(Function() Not elios.AttesaWriteSetting)
+            elios.InviaMappaCompress(Nothing)
+            EcuCable.Attendi(Function() Not elios.AttesaMappa)
+            PGAS = New Pegasus.TGAS
+            ' Ricevi Dati, then Invia Dati without opening a page.
+            Chiama(main, "MenuGetMap_Click")
+            EcuCable.Attendi(Function() Not main.FlagCaricaSetting)
+            Chiama(main, "MenuSendMap_Click")
+            EcuCable.Attendi(Function() Not elios.AttesaMappa)
+            PGAS = New Pegasus.TGAS
+            elios.AttesaSetting = True
+            elios.ReadSetting()
+            EcuCable.Attendi(Function() Not elios.AttesaSetting)
+            elios.LeggiMappaCompress(Nothing)
+            EcuCable.Attendi(Function() Not elios.AttesaMappaRead)
+            Assert.Equal(3, PGAS.Settaggi.TipoInniettore)
+            Assert.Equal(-7, PGAS.Mappa.Map(2, 5))
+            main.Dispose()
+        End Using
+    End Sub
 End Class
