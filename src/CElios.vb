@@ -631,8 +631,8 @@ Public Class CElios
         Invia("0W50" & Hx(index, 1))
     End Sub
 
-    Public Sub SettaIniettore(ByVal numero As Integer, ByVal speedUp As Decimal, ByVal dutyCycle As Integer, ByVal delta As Integer, ByVal speedUpPwm As Integer, ByVal dutySpeedUp As Integer)
-        Invia("0W51" & Hx(numero, 2) & Hx(CLng(speedUp * 100), 4) & Hx(dutyCycle, 4) & Hx(delta, 4) & Hx(speedUpPwm, 4) & Hx(dutySpeedUp, 4))
+    Public Sub SettaIniettore(ByVal numero As Integer, ByVal speedUp As Decimal, ByVal dutyCycle As Integer, ByVal delta As Decimal, ByVal speedUpPwm As Decimal, ByVal dutySpeedUp As Integer)
+        Invia("0W51" & Hx(numero, 2) & Hx(CLng(speedUp * 100), 4) & Hx(dutyCycle, 4) & Hx(CLng(delta * 100), 4) & Hx(CLng(speedUpPwm * 100), 4) & Hx(dutySpeedUp, 4))
     End Sub
 
     Public Sub SetRangeElettrovalvole(ByVal minimo As Integer, ByVal massimo As Integer)

@@ -446,7 +446,7 @@ Partial Class FrmMain
         '
         Me.MenuItem25.Index = 3
         Me.MenuItem25.Text = "Test Iniettori"
-        Me.MenuItem25.Visible = True
+        Me.MenuItem25.Visible = False
         '
         'PnlSfondo
         '

@@ -34,4 +34,32 @@ Public Class ScreenTests
             f.Dispose()
         Next
     End Sub
+
+    <Fact>
+    Public Sub ObdChartDrawsTheFourTrimsOnItsBackgroundAndOpensAgain()
+        TestEnv.LoadTexts()
+        Dim elios As Pegasus.CElios = Pegasus.My.MyProject.Forms.FrmMain.elios
+        Using f As New Pegasus.FormGraficoObd
+            f.VisualizzaDati()
+            f.VisualizzaDati()
+            elios.stIntegratoreBank1 = 20
+            elios.stIntegratoreBank2 = 10
+            elios.stIntegratoreLBank1 = -10
+            elios.stIntegratoreLBank2 = -20
+            f.AggiornaDati()
+            f.AggiornaDati()
+            Dim immagine As Bitmap = CType(f.PicObd.Image, Bitmap)
+            Dim colori As New HashSet(Of Integer)
+            For x As Integer = 0 To immagine.Width - 1
+                For y As Integer = 0 To immagine.Height - 1
+                    colori.Add(immagine.GetPixel(x, y).ToArgb())
+                Next
+            Next
+            For Each c As Color In {Color.Blue, Color.Green, Color.Red, Color.Orange}
+                Assert.Contains(c.ToArgb(), colori)
+            Next
+            ' Each update draws the plot afresh over an opaque background.
+            Assert.Equal(255, immagine.GetPixel(1, 1).A)
+        End Using
+    End Sub
 End Class

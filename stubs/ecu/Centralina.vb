@@ -45,8 +45,8 @@
 '   0W30            errors cleared -> 1W30
 '   0W03            partial counter cleared -> 1W03
 '   0W50 + injector(1)      the injector turned off, or on again -> 1W50
-'   0W51 + injector(2) speed-up (1/100)(4) duty(4) delta(4) speed-up PWM(4) duty speed-up(4)
-'                   the injector's test parameters -> 1W51
+'   0W51 + injector(2) speed-up (1/100)(4) duty(4) delta (1/100)(4) speed-up PWM (1/100)(4)
+'                   duty speed-up(4): the injector's test parameters -> 1W51
 '   0W52 + minimum(4) maximum(4)   the solenoid valves' current range -> 1W52
 '   0W60 + kind(1: 0 idle, 1 3000 rpm, 2 both) seconds(2) start from(1: 0 clear map, 1 this map,
 '                   2 the start value) start value(2s) -> 1W60; the calibration then advances a
