@@ -176,7 +176,7 @@ Public Class EcuServiceTests
             Assert.Equal("07100003", elios.VersHardware)
             Assert.Equal(&H54321L, elios.NumCentralina)
 
-            PGAS.Settaggi = New Pegasus.Tsettaggi With {.TemperMin = 50, .TipoInniettore = 2}
+            PGAS.Settaggi = New Pegasus.Tsettaggi With {.TempoMinimo = 50, .TipoInniettore = 2}
             elios.AttesaWriteSetting = True
             elios.SetSetting()
             EcuCable.Attendi(Function() Not elios.AttesaWriteSetting)
@@ -185,7 +185,7 @@ Public Class EcuServiceTests
             elios.AttesaSetting = True
             elios.ReadSetting()
             EcuCable.Attendi(Function() Not elios.AttesaSetting)
-            Assert.Equal(35, PGAS.Settaggi.TemperMin)
+            Assert.Equal(35, PGAS.Settaggi.TempoMinimo)
 
             ' Formatting clears what the unit keeps, its counters too.
             elios.FormattaECU()

@@ -73,8 +73,8 @@ Module Centralina
     Const NumParametri As Integer = 127
     Const NumIniettori As Integer = 8
     ' The parameters this unit acts on, by their place in the parameter block.
-    Const P_TemperMin As Integer = 1
     Const P_RipristinoMin As Integer = 5
+    Const P_TempoMinimo As Integer = 7
     Const P_OverBOOST As Integer = 8
     Const P_TipoInniettore As Integer = 13
     Const P_SensoreTemperatura As Integer = 15
@@ -194,7 +194,7 @@ Module Centralina
     ''' <summary>Factory parameters: switch to gas above 35 degrees, NTC 4.7 engine sensor, LPG feed.</summary>
     Private Sub Fabbrica()
         Array.Clear(parametri, 0, parametri.Length)
-        parametri(P_TemperMin) = 35
+        parametri(P_TempoMinimo) = 35
         parametri(P_TipoInniettore) = tipoIniettoreIniziale
         parametri(P_SensoreTemperatura) = 1
         parametri(P_LedSet) = 1
@@ -493,7 +493,7 @@ Module Centralina
         If carburante = 1 Then
             If giri < 300 Then motivo = 3 : Return motivo
             If parametri(P_TipoInniettore) = 0 Then motivo = 2 : Return motivo
-            If temperatura < parametri(P_TemperMin) Then motivo = 1 : Return motivo
+            If temperatura < parametri(P_TempoMinimo) Then motivo = 1 : Return motivo
         End If
         motivo = 0
         statoRichiesto = carburante
