@@ -35,7 +35,7 @@ Public Class EcuCable
         If elios Is Nothing Then elios = New Pegasus.CElios
         collegato = elios
         elios.StarTimer()
-        Attendi(Function() elios.GetSerialPort = Porta AndAlso elios.stSETTpSensTemp > 0 AndAlso elios.stFlagShow)
+        Attendi(Function() elios.GetSerialPort = Porta AndAlso elios.stSETTipoIniettore > 0 AndAlso elios.stFlagShow)
         Return elios
     End Function
 

@@ -61,7 +61,8 @@
 '     0W82 + record an S19 record, taken when its checksum is right -> 1W82 records taken(4)
 '     0W83          the firmware taken is started -> 1W83, then the start-up frame
 '   0W90            factory parameters -> 1W90, then the unit starts again
-'   0W91            everything kept is cleared (format) -> 1W91, then the unit starts again
+'   0W91            format: everything kept is cleared, the parameters back to the factory's ->
+'                   1W91, then the unit starts again
 '   0W92 + hardware(8 chars) unit number(8)   a new serial number -> 1W92, then it starts again
 ' On gas the engine's own control unit corrects the petrol injection time by the mixture error:
 ' the correction this engine needs on gas (12 %) less the map cell at the current rpm and time.
@@ -72,7 +73,7 @@ Module Centralina
     Const TickXSec As Integer = 100
     Const NumParametri As Integer = 127
     Const NumIniettori As Integer = 8
-    ' The parameters this unit acts on, by their place in the parameter block.
+    ' The parameters this unit acts on or sets, by their place in the parameter block.
     Const P_RipristinoMin As Integer = 5
     Const P_TempoMinimo As Integer = 7
     Const P_OverBOOST As Integer = 8
@@ -80,6 +81,8 @@ Module Centralina
     Const P_SensoreTemperatura As Integer = 15
     Const P_StrategiaAcc As Integer = 16
     Const P_LedSet As Integer = 19
+    Const P_RPM_TempoMinimo As Integer = 20
+    Const P_RPM_Moltiplicatore As Integer = 21
     Const P_SVEnabled As Integer = 48
     Const P_Transitori As Integer = 63
     Const P_ContributoBenzina As Integer = 73
@@ -191,15 +194,18 @@ Module Centralina
 
     Private tipoIniettoreIniziale As Integer
 
-    ''' <summary>Factory parameters: switch to gas above 35 degrees, NTC 4.7 engine sensor, LPG feed.</summary>
+    ''' <summary>
+    ''' Factory parameters: the program's defaults (rpm time 1.2 ms, multiplier 1, standard
+    ''' sensors, LPG feed), switch to gas above 35 degrees.
+    ''' </summary>
     Private Sub Fabbrica()
         Array.Clear(parametri, 0, parametri.Length)
         parametri(P_TempoMinimo) = 35
+        parametri(P_RPM_TempoMinimo) = 120
+        parametri(P_RPM_Moltiplicatore) = 1
         parametri(P_TipoInniettore) = tipoIniettoreIniziale
-        parametri(P_SensoreTemperatura) = 1
         parametri(P_LedSet) = 1
         parametri(P_StrategiaAcc) = 150
-        parametri(P_TipoSensoreTemperaturaGas) = 1
     End Sub
 
     ''' <summary>What a start of the unit resets.</summary>
@@ -392,7 +398,7 @@ Module Centralina
                 riavvia = True
                 Return "1W90"
             Case "W91"
-                Array.Clear(parametri, 0, parametri.Length)
+                Fabbrica()
                 Array.Clear(mappa, 0, mappa.Length)
                 Array.Clear(semplice, 0, semplice.Length)
                 tickBenzina = 0 : tickGpl = 0 : tickParziale = 0 : tickVita = 0
