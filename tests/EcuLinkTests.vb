@@ -35,24 +35,20 @@ Public Class EcuLinkTests
     End Sub
 
     <Fact>
-    Public Sub FuelSwitchIsConfirmedOrRefusedByTheUnit()
+    Public Sub FuelSwitchWaitsForTheEngineAndSaysWhy()
         Using cavo As New EcuCable()
             Dim elios As Pegasus.CElios = cavo.Collega()
-            ' Below the switch temperature (35 degrees) the unit refuses gas and says why.
+            ' Below the switch temperature (35 degrees) the unit holds gas, pending, and says why.
             cavo.Comando("temp 20")
             EcuCable.Attendi(Function() elios.stTemperatura < 30)
             elios.Commuta(1, False)
-            EcuCable.Attendi(Function() Not elios.AttesaCommutazione)
+            EcuCable.Attendi(Function() Not elios.AttesaCommutazione AndAlso elios.stAttesaCommutazione = 1)
             Assert.Equal(Pegasus.Librearia.CText("Temperatura insufficiente per la commutazione"), elios.GetErrOnComm)
-
-            cavo.Comando("temp 60")
-            EcuCable.Attendi(Function() elios.stTemperatura > 55)
             Assert.Equal(0, elios.stStato)
-            elios.Commuta(1, False)
-            EcuCable.Attendi(Function() Not elios.AttesaCommutazione)
-            Assert.Equal("", elios.GetErrOnComm)
-            EcuCable.Attendi(Function() elios.stAttesaCommutazione = 1 OrElse elios.stStato = 1)
-            EcuCable.Attendi(Function() elios.stStato = 1)
+
+            ' Warm, the engine gets the gas it waited for.
+            cavo.Comando("temp 60")
+            EcuCable.Attendi(Function() elios.stStato = 1 AndAlso elios.stAttesaCommutazione = 0)
             ' -1 asks for the other fuel.
             elios.Commuta(-1, False)
             EcuCable.Attendi(Function() elios.stStato = 0)

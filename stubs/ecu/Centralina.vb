@@ -19,8 +19,8 @@
 '                   with 1WF0.
 '   0R01            live values -> 1R01 rpm(4) engine temperature raw(4) gas pressure raw(4)
 '                   battery raw(4) lambda1 mV(4) lambda2 mV(4) MAP raw(4) gas temperature raw(4)
-'                   fuel state(2: FF off, 00 petrol, 01 gas) switch pending(1) switch refusal
-'                   reason(1) OBD present(1) OBD type(2, FF none) MIL(1) rpm signal present(1)
+'                   fuel state(2: FF off, 00 petrol, 01 gas) switch pending(1) why it waits or
+'                   is refused(1) OBD present(1) OBD type(2, FF none) MIL(1) rpm signal present(1)
 '                   rpm split(1) errors held(2) LED set(1) level ADC(4) strategy LEDs(2: bit 0
 '                   acceleration, 1 overboost, 2 idle recovery, 3 valve saver, 4 transients,
 '                   5 petrol contribution) fuel trims bank 1, bank 2, long bank 1, long bank 2
@@ -33,8 +33,10 @@
 '   0R10            parameters -> 1R10 then 127 parameters (4s each; see the P_ constants)
 '   0W10 + 127x(4s) parameters written -> 1W10
 '   0W20 + fuel(2: 00 petrol, 01 gas, FF the other) + at once(1) -> 1W20 result(1): 0 accepted
-'                   (the switch follows after a short wait, unless at once), 1 engine temperature
-'                   below the switch temperature, 2 no injector type set, 3 engine not running
+'                   (the switch follows after a short wait, unless at once), 2 refused: no
+'                   injector type set; 1 engine below the switch temperature or 3 engine not
+'                   running: gas is held, pending with this reason in the live values, until the
+'                   engine allows it (then it switches) or the other fuel is asked for
 '   0R40            map -> 1R40 then the 15 x 20 map cells (2s each, row after row) and the 21
 '                   points of the simple map (2s each)
 '   0W40 + the same data: map written -> 1W40
@@ -493,17 +495,27 @@ Module Centralina
         Return risposta & H(somma, 2)
     End Function
 
-    ''' <summary>Asks for a fuel; the answer is 0 when the switch will happen, else the reason why not.</summary>
+    ''' <summary>
+    ''' Asks for a fuel; the answer is 0 when the switch will happen, 2 when it is refused, or the
+    ''' reason why gas is held until the engine allows it.
+    ''' </summary>
     Private Function Commuta(ByVal carburante As Integer, ByVal subito As Boolean) As Integer
         If carburante < 0 Then carburante = If(stato = 1 OrElse statoRichiesto = 1, 0, 1)
-        If carburante = 1 Then
-            If giri < 300 Then motivo = 3 : Return motivo
-            If parametri(P_TipoInniettore) = 0 Then motivo = 2 : Return motivo
-            If temperatura < parametri(P_TempoMinimo) Then motivo = 1 : Return motivo
-        End If
-        motivo = 0
+        motivo = If(carburante = 1, MotivoGas(), 0)
+        If motivo = 2 Then Return motivo
         statoRichiesto = carburante
-        commutaAlle = If(subito, DateTime.Now, DateTime.Now.AddMilliseconds(1500))
+        commutaAlle = If(motivo <> 0, DateTime.MaxValue, If(subito, DateTime.Now, DateTime.Now.AddMilliseconds(1500)))
+        Return motivo
+    End Function
+
+    ''' <summary>
+    ''' Why gas can't be had now: 3 engine not running, 2 no injector type, 1 engine below the
+    ''' switch temperature; 0 when it can.
+    ''' </summary>
+    Private Function MotivoGas() As Integer
+        If giri < 300 Then Return 3
+        If parametri(P_TipoInniettore) = 0 Then Return 2
+        If temperatura < parametri(P_TempoMinimo) Then Return 1
         Return 0
     End Function
 
@@ -683,6 +695,11 @@ Module Centralina
                     Calibra()
                     ' A calibrating unit reports its progress unasked, twice a second.
                     If (conta Mod 5 = 0 OrElse calibraFinoA = 0) AndAlso Not muto Then Invia("1R01" & ValoriLive())
+                End If
+                ' A held gas request goes through once the engine allows it.
+                If motivo <> 0 AndAlso statoRichiesto <> stato Then
+                    motivo = MotivoGas()
+                    If motivo = 0 Then commutaAlle = DateTime.Now
                 End If
                 If DateTime.Now >= commutaAlle Then
                     stato = statoRichiesto
