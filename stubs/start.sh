@@ -34,6 +34,7 @@ awk -v p="$port" '/<value name="Porta"/ {skip = 1}
   skip { if (/<\/value>/) skip = 0; next }
   /<\/values>/ { print "<value name=\"Porta\" type=\"string\">" p "</value>" }
   { print }' "$reg/values.xml" > "$reg/values.xml.new" && mv "$reg/values.xml.new" "$reg/values.xml"
-run=(env MONO_IOMAP=all LD_PRELOAD="$out/libptyioctl.so" mono Pegasus.exe)
+# fontconfig draws the LCD boxes' font "LcdD", which Debian lacks, with fonts-dseg's DSEG7 Classic.
+run=(env MONO_IOMAP=all LD_PRELOAD="$out/libptyioctl.so" FONTCONFIG_FILE="$root/stubs/fonts.conf" mono Pegasus.exe)
 if [ -z "${DISPLAY:-}" ]; then run=(xvfb-run -a "${run[@]}"); fi
 "${run[@]}"
