@@ -19,8 +19,8 @@
 '                   with 1WF0.
 '   0R01            live values -> 1R01 rpm(4) engine temperature raw(4) gas pressure raw(4)
 '                   battery raw(4) lambda1 mV(4) lambda2 mV(4) MAP raw(4) gas temperature raw(4)
-'                   fuel state(2: FF off, 00 petrol, 01 gas) switch pending(1) switch refusal
-'                   reason(1) OBD present(1) OBD type(2, FF none) MIL(1) rpm signal present(1)
+'                   fuel state(2: FF off, 00 petrol, 01 gas) switch pending(1) why it waits or
+'                   is refused(1) OBD present(1) OBD type(2, FF none) MIL(1) rpm signal present(1)
 '                   rpm split(1) errors held(2) LED set(1) level ADC(4) strategy LEDs(2: bit 0
 '                   acceleration, 1 overboost, 2 idle recovery, 3 valve saver, 4 transients,
 '                   5 petrol contribution) fuel trims bank 1, bank 2, long bank 1, long bank 2
@@ -33,8 +33,10 @@
 '   0R10            parameters -> 1R10 then 127 parameters (4s each; see the P_ constants)
 '   0W10 + 127x(4s) parameters written -> 1W10
 '   0W20 + fuel(2: 00 petrol, 01 gas, FF the other) + at once(1) -> 1W20 result(1): 0 accepted
-'                   (the switch follows after a short wait, unless at once), 1 engine temperature
-'                   below the switch temperature, 2 no injector type set, 3 engine not running
+'                   (the switch follows after a short wait, unless at once), 2 refused: no
+'                   injector type set; 1 engine below the switch temperature or 3 engine not
+'                   running: gas is held, pending with this reason in the live values, until the
+'                   engine allows it (then it switches) or the other fuel is asked for
 '   0R40            map -> 1R40 then the 15 x 20 map cells (2s each, row after row) and the 21
 '                   points of the simple map (2s each)
 '   0W40 + the same data: map written -> 1W40
@@ -61,7 +63,8 @@
 '     0W82 + record an S19 record, taken when its checksum is right -> 1W82 records taken(4)
 '     0W83          the firmware taken is started -> 1W83, then the start-up frame
 '   0W90            factory parameters -> 1W90, then the unit starts again
-'   0W91            everything kept is cleared (format) -> 1W91, then the unit starts again
+'   0W91            format: everything kept is cleared, the parameters back to the factory's ->
+'                   1W91, then the unit starts again
 '   0W92 + hardware(8 chars) unit number(8)   a new serial number -> 1W92, then it starts again
 ' On gas the engine's own control unit corrects the petrol injection time by the mixture error:
 ' the correction this engine needs on gas (12 %) less the map cell at the current rpm and time.
@@ -72,14 +75,16 @@ Module Centralina
     Const TickXSec As Integer = 100
     Const NumParametri As Integer = 127
     Const NumIniettori As Integer = 8
-    ' The parameters this unit acts on, by their place in the parameter block.
-    Const P_TemperMin As Integer = 1
+    ' The parameters this unit acts on or sets, by their place in the parameter block.
     Const P_RipristinoMin As Integer = 5
+    Const P_TempoMinimo As Integer = 7
     Const P_OverBOOST As Integer = 8
     Const P_TipoInniettore As Integer = 13
     Const P_SensoreTemperatura As Integer = 15
     Const P_StrategiaAcc As Integer = 16
     Const P_LedSet As Integer = 19
+    Const P_RPM_TempoMinimo As Integer = 20
+    Const P_RPM_Moltiplicatore As Integer = 21
     Const P_SVEnabled As Integer = 48
     Const P_Transitori As Integer = 63
     Const P_ContributoBenzina As Integer = 73
@@ -191,15 +196,18 @@ Module Centralina
 
     Private tipoIniettoreIniziale As Integer
 
-    ''' <summary>Factory parameters: switch to gas above 35 degrees, NTC 4.7 engine sensor, LPG feed.</summary>
+    ''' <summary>
+    ''' Factory parameters: the program's defaults (rpm time 1.2 ms, multiplier 1, standard
+    ''' sensors, LPG feed), switch to gas above 35 degrees.
+    ''' </summary>
     Private Sub Fabbrica()
         Array.Clear(parametri, 0, parametri.Length)
-        parametri(P_TemperMin) = 35
+        parametri(P_TempoMinimo) = 35
+        parametri(P_RPM_TempoMinimo) = 120
+        parametri(P_RPM_Moltiplicatore) = 1
         parametri(P_TipoInniettore) = tipoIniettoreIniziale
-        parametri(P_SensoreTemperatura) = 1
         parametri(P_LedSet) = 1
         parametri(P_StrategiaAcc) = 150
-        parametri(P_TipoSensoreTemperaturaGas) = 1
     End Sub
 
     ''' <summary>What a start of the unit resets.</summary>
@@ -392,7 +400,7 @@ Module Centralina
                 riavvia = True
                 Return "1W90"
             Case "W91"
-                Array.Clear(parametri, 0, parametri.Length)
+                Fabbrica()
                 Array.Clear(mappa, 0, mappa.Length)
                 Array.Clear(semplice, 0, semplice.Length)
                 tickBenzina = 0 : tickGpl = 0 : tickParziale = 0 : tickVita = 0
@@ -487,17 +495,27 @@ Module Centralina
         Return risposta & H(somma, 2)
     End Function
 
-    ''' <summary>Asks for a fuel; the answer is 0 when the switch will happen, else the reason why not.</summary>
+    ''' <summary>
+    ''' Asks for a fuel; the answer is 0 when the switch will happen, 2 when it is refused, or the
+    ''' reason why gas is held until the engine allows it.
+    ''' </summary>
     Private Function Commuta(ByVal carburante As Integer, ByVal subito As Boolean) As Integer
         If carburante < 0 Then carburante = If(stato = 1 OrElse statoRichiesto = 1, 0, 1)
-        If carburante = 1 Then
-            If giri < 300 Then motivo = 3 : Return motivo
-            If parametri(P_TipoInniettore) = 0 Then motivo = 2 : Return motivo
-            If temperatura < parametri(P_TemperMin) Then motivo = 1 : Return motivo
-        End If
-        motivo = 0
+        motivo = If(carburante = 1, MotivoGas(), 0)
+        If motivo = 2 Then Return motivo
         statoRichiesto = carburante
-        commutaAlle = If(subito, DateTime.Now, DateTime.Now.AddMilliseconds(1500))
+        commutaAlle = If(motivo <> 0, DateTime.MaxValue, If(subito, DateTime.Now, DateTime.Now.AddMilliseconds(1500)))
+        Return motivo
+    End Function
+
+    ''' <summary>
+    ''' Why gas can't be had now: 3 engine not running, 2 no injector type, 1 engine below the
+    ''' switch temperature; 0 when it can.
+    ''' </summary>
+    Private Function MotivoGas() As Integer
+        If giri < 300 Then Return 3
+        If parametri(P_TipoInniettore) = 0 Then Return 2
+        If temperatura < parametri(P_TempoMinimo) Then Return 1
         Return 0
     End Function
 
@@ -677,6 +695,11 @@ Module Centralina
                     Calibra()
                     ' A calibrating unit reports its progress unasked, twice a second.
                     If (conta Mod 5 = 0 OrElse calibraFinoA = 0) AndAlso Not muto Then Invia("1R01" & ValoriLive())
+                End If
+                ' A held gas request goes through once the engine allows it.
+                If motivo <> 0 AndAlso statoRichiesto <> stato Then
+                    motivo = MotivoGas()
+                    If motivo = 0 Then commutaAlle = DateTime.Now
                 End If
                 If DateTime.Now >= commutaAlle Then
                     stato = statoRichiesto
