@@ -78,13 +78,18 @@ Public Class CDial
 
         ' Repainting the clean dial first erases the previous needle.
         gra.DrawImage(img, 0, 0)
-        gra.DrawLine(New System.Drawing.Pen(Color.Red, SpessoreBarra), Centro.X, Centro.Y, CSng(Centro.X + x1), CSng(Centro.Y - y1))
+        Using penAgo As New System.Drawing.Pen(Color.Red, SpessoreBarra)
+            gra.DrawLine(penAgo, Centro.X, Centro.Y, CSng(Centro.X + x1), CSng(Centro.Y - y1))
+        End Using
 
         x1 = System.Math.Sin(AngoloMin) * 14
         y1 = System.Math.Cos(AngoloMin) * 14
 
-        gra.DrawLine(New System.Drawing.Pen(Color.FromArgb(59, 59, 59), SpessoreBarra), Centro.X, Centro.Y, CSng(Centro.X + x1), CSng(Centro.Y - y1))
+        Using penCentro As New System.Drawing.Pen(Color.FromArgb(59, 59, 59), SpessoreBarra)
+            gra.DrawLine(penCentro, Centro.X, Centro.Y, CSng(Centro.X + x1), CSng(Centro.Y - y1))
+        End Using
         gra.DrawString(Format(Appoggio, Formato) & Unimis, TextFont, Brushes.Wheat, TextX, TextY)
+        gra.Dispose()
         pic.Refresh()
     End Sub
     '----------------------------------------------------------------
