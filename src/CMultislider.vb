@@ -44,12 +44,16 @@ Public Class CMultiSlider
 
         'linee separatrici
         For i = 0 To _numslide - 1
-            _gr.DrawLine(New Pen(Color.Gray, 3), New Point(0, _hSplit * i + _hSplit / 2 + _margintop), New Point(_pic.Width, _hSplit * i + _hSplit / 2 + _margintop))
+            Using p As New Pen(Color.Gray, 3)
+                _gr.DrawLine(p, New Point(0, _hSplit * i + _hSplit / 2 + _margintop), New Point(_pic.Width, _hSplit * i + _hSplit / 2 + _margintop))
+            End Using
         Next
 
         'scrittura valori
         For i = _minValue To _maxValue Step 20
-            _gr.DrawLine(New Pen(Color.DarkGray, 3), New Point((i - _minValue) * _wSplit, 0), New Point((i - _minValue) * _wSplit, 15))
+            Using p As New Pen(Color.DarkGray, 3)
+                _gr.DrawLine(p, New Point((i - _minValue) * _wSplit, 0), New Point((i - _minValue) * _wSplit, 15))
+            End Using
 
             Dim size As New SizeF()
 
@@ -67,6 +71,7 @@ Public Class CMultiSlider
 
         ' Taken after the grid and scale are drawn, so ShowValues can wipe old sliders by painting
         ' this over them.
+        If _img IsNot Nothing Then _img.Dispose()
         _img = _pic.Image.Clone
     End Sub
 
