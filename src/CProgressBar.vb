@@ -21,6 +21,7 @@ Public Class CProgressBar
 
         graph.DrawImage(img, 0, 0)
         graph.FillRectangle(colBarra, New Rectangle(0, 0, x, pic.Height))
+        graph.Dispose()
 
         pic.Refresh()
 
