@@ -25,9 +25,15 @@ Public Class CSerbatoio
         brush = New SolidBrush(Color.Black)
 
         For i = 0 To 100 Step 25
-            graph.DrawLine(New Pen(Color.Black), 30, 105 - i, 40, 105 - i)
+            Using linePen As New Pen(Color.Black)
+                graph.DrawLine(linePen, 30, 105 - i, 40, 105 - i)
+            End Using
             graph.DrawString(Mid("   ", 1, 3 - Len(CStr(i))) & CStr(i), font, brush, 8, 105 - i - 5)
         Next
+
+        font.Dispose()
+        brush.Dispose()
+        graph.Dispose()
 
         pic.Refresh()
     End Sub
@@ -46,12 +52,17 @@ Public Class CSerbatoio
 
         brush = New SolidBrush(colore)
         graph.FillRectangle(brush, New Rectangle(47, 105 - val, 35, val))
+        brush.Dispose()
 
         Dim font As Font
         Dim i As Integer
 
         font = New Font("Arial", 6, FontStyle.Bold)
         brush = New SolidBrush(Color.Black)
+
+        font.Dispose()
+        brush.Dispose()
+        graph.Dispose()
 
         pic.Refresh()
 
