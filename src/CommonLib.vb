@@ -541,6 +541,8 @@ Module CommonLib
             Next
         Catch ex As ArgumentException
 
+        Finally
+            rR.Close()
         End Try
         Return bytRet
     End Function
@@ -594,7 +596,7 @@ Module CommonLib
 
 
         MsgBox("Generazione per HW : " & HWCompatibility & " " & fwName)
-        fs = New IO.FileStream(Application.StartupPath & "\" & fwName, IO.FileMode.OpenOrCreate, IO.FileAccess.Write)
+        fs = New IO.FileStream(Application.StartupPath & "\" & fwName, IO.FileMode.Create, IO.FileAccess.Write)
         Clipboard.SetText(Application.StartupPath & "\" & fwName)
         res = New Resources.ResourceWriter(fs)
 
@@ -749,6 +751,7 @@ Module CommonLib
             lvVocV1 = v1.Split(".")
             lvVocV2 = v2.Split(".")
             jMax = IIf(untilRelease = True, 2, lvVocV1.Length)
+            If lvVocV2.Length < jMax Then ReDim Preserve lvVocV2(jMax - 1)
 
             For j = 1 To jMax Step 1
                 If Val(lvVocV1(j - 1)) > Val(lvVocV2(j - 1)) Then
