@@ -48,7 +48,7 @@ Public Class FrmConnect
             Return
         End If
         _value = _value + 1
-        Me.Opacity = _value
+        Me.Opacity = _value / 100
         Me.Refresh()
         If _value = 100 Then aTimer.Enabled = False
     End Sub
