@@ -517,6 +517,7 @@ Partial Public Class FrmMain
             FrmProgress.Barra.Value = i
             System.Threading.Thread.Sleep(10)
         Next
+        x = Not elios.AttesaWriteSetting
 
         If Not flWait Then
             FrmProgress.Barra.Value = FrmProgress.Barra.Maximum
