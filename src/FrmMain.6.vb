@@ -340,6 +340,11 @@ Partial Public Class FrmMain
 				CMTSetLed(5, 1)
 			End If
 
+		Catch ex As Exception
+
+		End Try
+
+		Try
 			'Gestisco i led di stato
 			If elios.stLedSet = 1 Then
 				CMTSetLed(7, 1)
@@ -648,8 +653,9 @@ Partial Public Class FrmMain
 	End Sub
 
 	Private Sub MenuItem2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem2.Click, MenuPrint.Click
-		Dim tmpFrm As New FrmStampa()
-		tmpFrm.ShowDialog()
+		Using tmpFrm As New FrmStampa()
+			tmpFrm.ShowDialog()
+		End Using
 	End Sub
 
 	Private Sub FrmMain_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
