@@ -89,14 +89,15 @@ Partial Public Class FrmMain
                 count += 1
             End While
             Thread.Sleep(1000)
-            TimerMain.Enabled = True
-            elios.StarTimer()
             Cursor = Cursors.Default
             If elios.AggiornaFirmware(OParDialog.FileName) = True Then
                 elios.stBootloader = False
                 FlagReload = True
                 elios.Disconnect()
                 Thread.Sleep(1000)
+                TimerMain.Enabled = True
+                elios.StarTimer()
+            Else
                 TimerMain.Enabled = True
                 elios.StarTimer()
             End If
