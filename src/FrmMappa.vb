@@ -1115,10 +1115,10 @@ Public Class FrmMappa
             val = "TextBox" + CStr(col)
             myTB = TextBoxobj.Controls.Item(val)
             valore = myTB.Text
-            If myTB.Text.Trim.Length = 0 Then valore = "0"
+            If myTB.Text.Trim.Length = 0 Or myTB.Text.Trim = "-" Then valore = "0"
             vCol = 2 * col
 
-            ' Each box has to hold an integer or be empty; empty text was turned into 0 above.
+            ' Each box has to hold an integer, be empty or hold a lone '-'; those were turned into 0 above.
             PGAS.MappaSemplice(vCol) = Integer.Parse(valore)
 
             intVal1 = IIf(col = 1, 0, PGAS.MappaSemplice(vCol - 2))
@@ -1132,7 +1132,7 @@ Public Class FrmMappa
             val = "TextBox" + CStr(col)
             myTB = TextBoxobj.Controls.Item(val)
             valore = myTB.Text
-            If myTB.Text.Trim.Length = 0 Then valore = "0"
+            If myTB.Text.Trim.Length = 0 Or myTB.Text.Trim = "-" Then valore = "0"
             ' Box n maps straight to entry n + 5, so boxes 6-15 fill entries 11-20.
             PGAS.MappaSemplice(col + 5) = Integer.Parse(valore)
         Next
@@ -1616,6 +1616,7 @@ Public Class FrmMappa
 
 
         If FrmMain.elios.AttesaCommutazione = True Then
+            FrmMain.elios.StarTimer()
             MsgBox(CText("Errore Commutazione"), MsgBoxStyle.Critical)
             PanelInfo.Visible = False
             PanelCorr.Visible = True
@@ -1630,7 +1631,7 @@ Public Class FrmMappa
         Do While DateDiff(DateInterval.Second, ultimo, unCicloSecondo) < secondiPerCiclo
             unCicloSecondo = Now()
             System.Windows.Forms.Application.DoEvents()
-            ProgressAdatt.Value = CInt(DateDiff(DateInterval.Second, inizio, Now))
+            ProgressAdatt.Value = Min(DateDiff(DateInterval.Second, inizio, Now), ProgressAdatt.Maximum)
         Loop
 
         mwsVal2 = 0
@@ -1643,7 +1644,7 @@ Public Class FrmMappa
             System.Threading.Thread.Sleep(250)
             mwsVal2 += FrmMain.elios.Iniettori(0).MsBenzina
             numTent += 1
-            ProgressAdatt.Value = CInt(DateDiff(DateInterval.Second, inizio, Now))
+            ProgressAdatt.Value = Min(DateDiff(DateInterval.Second, inizio, Now), ProgressAdatt.Maximum)
         Loop
 
         tps = mwsVal2 / numTent
@@ -1664,7 +1665,7 @@ Public Class FrmMappa
 
                 FrmMain.elios.Commuta(0, False)
                 System.Windows.Forms.Application.DoEvents()
-                ProgressAdatt.Value = DateDiff(DateInterval.Second, inizio, Now)
+                ProgressAdatt.Value = Min(DateDiff(DateInterval.Second, inizio, Now), ProgressAdatt.Maximum)
             Loop
             FrmMain.elios.StarTimer()
         End If
@@ -2001,7 +2002,7 @@ Public Class FrmMappa
     End Sub
 
     Private Sub FrmMappa_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
-        If e.KeyCode = Keys.Space Then
+        If e.KeyCode = Keys.Space And btInvia.Focused Then
             _isEnterKey = True
         End If
     End Sub
