@@ -41,6 +41,7 @@ Partial Public Class FrmMain
                 End If
             End If
         End If
+        FAuto.Dispose()
         ShowForm(0, False)
     End Sub
 

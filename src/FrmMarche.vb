@@ -3,6 +3,7 @@ Public Class FrmMarche
     ''' Stays empty if the window closes without a click on a brand.
     ''' </summary>
     Public MarcaSel As String = ""
+    Private Immagini As New System.Collections.Generic.List(Of Image)
 
     Private Sub FrmMarche_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Text = CText("Marche autoveicoli")
@@ -46,7 +47,11 @@ Public Class FrmMarche
                     ' Stampo (se esiste) l'immagine 
                     If Icona < DBTemp.DTB.Rows.Count Then
                         Griglia.Rows(LoopRiga).Height = AltezzaImmagine
-                        Griglia.SetCellImage(LoopRiga, LoopCol, Image.FromFile(PercorsoMarche & DBTemp.DTB.Rows(Icona).Item("File").ToString))
+                        Using ImgFile As Image = Image.FromFile(PercorsoMarche & DBTemp.DTB.Rows(Icona).Item("File").ToString)
+                            Dim ImgCopia As New Bitmap(ImgFile)
+                            Immagini.Add(ImgCopia)
+                            Griglia.SetCellImage(LoopRiga, LoopCol, ImgCopia)
+                        End Using
                         Griglia.Rows(LoopRiga).ImageAlign = C1.Win.C1FlexGrid.ImageAlignEnum.CenterCenter
                         ' Se l'immagine e' quella delle Tutte le marche, allora inserisco il testo nella riga dell'immagine
                         If DBTemp.DTB.Rows(Icona).Item("Marca").ToString.Trim.ToLower = "tutte le marche" Then
@@ -76,5 +81,12 @@ Public Class FrmMarche
             MarcaSel = MarcaTemp
             Close()
         End If
+    End Sub
+
+    Private Sub FrmMarche_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
+        For Each Img As Image In Immagini
+            Img.Dispose()
+        Next
+        Immagini.Clear()
     End Sub
 End Class
