@@ -392,12 +392,11 @@ Public Class FrmOBD
         Dim obdErr As String
         Try
             LblErrors.Text = ""
-            ' Three codes from stOBDDTC(0..5), two bytes each. Each byte's hex digits are read as
-            ' a decimal number, so 0x01 and 0x70 give "P0170". A byte with a hex letter makes CInt
-            ' throw, and the Catch ends the list there.
+            ' Three codes from stOBDDTC(0..5), two bytes each. Each byte is written as two hex
+            ' digits, so 0x01 and 0x70 give "P0170".
             For idx = 0 To 5 Step 2
                 ' hotfix della frequenza errata 
-                obdErr = Format(CInt(Hex(FrmMain.elios.stOBDDTC(idx))), "0#") & Format(CInt(Hex(FrmMain.elios.stOBDDTC(idx + 1))), "0#")
+                obdErr = fillHex(FrmMain.elios.stOBDDTC(idx)) & fillHex(FrmMain.elios.stOBDDTC(idx + 1))
                 obdErr = "P" & obdErr
                 LblErrors.Text = LblErrors.Text & CommonLib.ReadOBDCodes(obdErr) & vbLf
             Next
@@ -408,13 +407,14 @@ Public Class FrmOBD
 
     Private Sub creaFileDescrizioni()
 
-        Dim myStreamReaderEnglish As StreamReader
-        Dim myStreamReaderItalian As StreamReader
+        Dim myStreamReaderEnglish As StreamReader = Nothing
+        Dim myStreamReaderItalian As StreamReader = Nothing
         Dim strNewRisEn As String
         Dim strNewRisIt As String
         Dim strText As String = ""
         Dim strOldGr As String = ""
 
+        Try
         myStreamReaderEnglish = My.Computer.FileSystem.OpenTextFileReader("d:\soft\eis\eliosx16\pegasusx16\documents\obdcodesen.txt")
         myStreamReaderItalian = My.Computer.FileSystem.OpenTextFileReader("d:\soft\eis\eliosx16\pegasusx16\documents\obdcodesit.txt")
 
@@ -449,7 +449,10 @@ Public Class FrmOBD
 
         End While
 
-        myStreamReaderEnglish.Close()
+        Finally
+            If myStreamReaderEnglish IsNot Nothing Then myStreamReaderEnglish.Close()
+            If myStreamReaderItalian IsNot Nothing Then myStreamReaderItalian.Close()
+        End Try
 
     End Sub
 End Class
