@@ -145,6 +145,8 @@ Module Librearia
         Y = CInt((Pic.Height - SI.Height) / 2 - 1)
 
         G.DrawString(S, f, B, x, Y)
+        G.Dispose()
+        f.Dispose()
 
         Pic.Refresh()
     End Sub
@@ -355,6 +357,9 @@ Module Librearia
             MsgBox(ex.Message)
         Catch ex As Exception
             MessageBox.Show(ex.ToString())
+        Finally
+            mail.Dispose()
+            smtp.Dispose()
         End Try
     End Sub
 #End Region
