@@ -109,6 +109,7 @@ Public Class Seriale
             Catch ex As Exception
                 ErrorFound = True
                 LastError = ex.Message
+                If hserial.IsOpen Then hserial.Close()
                 Threading.Thread.Sleep(1000)
 
             End Try
@@ -145,6 +146,7 @@ Public Class Seriale
                     Catch ex As Exception
                         ErrorFound = True
                         LastError = ex.Message
+                        If hserial.IsOpen Then hserial.Close()
                         Threading.Thread.Sleep(1000)
                     End Try
 
@@ -391,11 +393,12 @@ Public Class Seriale
         End If
 
         ComBuffer = Mid(appO, msgPos)
+        flBuffer = True
         If Mid(ComBuffer, 1, 4) = "1R00" Then
             ' Reply layout, 1-based: characters 5-8 hold TickXSec in hex, 9-14 the firmware as
             ' three hex bytes, 15-22 the hardware text and 23-30 the unit number.
-            TickXSec = CLng("&h" & Mid(ComBuffer, 5, 4))
             Try
+                TickXSec = CLng("&h" & Mid(ComBuffer, 5, 4))
                 ' Example: "01", "03" and "0A" give "1.3.10".
                 VersFirmware = CInt("&h" & Mid(ComBuffer, 9, 2))
                 VersFirmware = VersFirmware & "." & CInt("&h" & Mid(ComBuffer, 11, 2))
