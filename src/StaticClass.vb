@@ -286,7 +286,9 @@ Public Class CGraph
 		gr.DrawImage(img, 0, 0)
 		X = xPos + 30
 		Y = yPos + gHeight - 5
-		gr.DrawLine(New Pen(Color.Gray, 1), X, Y, X, yPos + 5)
+		Using p As New Pen(Color.Gray, 1)
+			gr.DrawLine(p, X, Y, X, yPos + 5)
+		End Using
 		Valore = gMin / Scale
 		' Gridlines are evenly spaced in pixels. With Scale 1, integer division gives label steps
 		' such as gMin 0, gMax 99, gPasso 5: 100 \ 5 = 20, so labels read 0, 20, 40, 60, 80.
@@ -299,11 +301,14 @@ Public Class CGraph
 		End If
 		For Index = 0 To gPasso - 1
 			TextSize = gr.MeasureString(Format(Valore, ScaleFormat), TextFont)
-			gr.DrawLine(New Pen(Color.Gray, 1), X, Y, gWidth + xPos - 5, Y)
+			Using p As New Pen(Color.Gray, 1)
+				gr.DrawLine(p, X, Y, gWidth + xPos - 5, Y)
+			End Using
 			gr.DrawString(Format(Valore, ScaleFormat), TextFont, ColorText, X - TextSize.Width, Y - 10)
 			Y = Y - StepY
 			Valore = Valore + StepVal
 		Next
+		gr.Dispose()
 	End Sub
 	Public Sub ShowValues()
 		Dim LineTemp As CLine
@@ -354,9 +359,13 @@ Public Class CGraph
 						If (Coordinate.Count = 0) Then AddCoords(Index - 1, ColIndex, X1, OrigY - Y1)
 						AddCoords(Index, ColIndex, X2, OrigY - Y2)
 						If Not flagShowPoint Then
-							gr.DrawLine(New Pen(LineTemp.Colore, 2), X1, OrigY - Y1, X2, OrigY - Y2)
+							Using p As New Pen(LineTemp.Colore, 2)
+								gr.DrawLine(p, X1, OrigY - Y1, X2, OrigY - Y2)
+							End Using
 						Else
-							gr.DrawLine(New Pen(LineTemp.Colore, 1), X1, OrigY - Y1, X2, OrigY - Y2)
+							Using p As New Pen(LineTemp.Colore, 1)
+								gr.DrawLine(p, X1, OrigY - Y1, X2, OrigY - Y2)
+							End Using
 							gr.FillEllipse(Brushes.Black, X2 - 2, OrigY - Y2 - 2, 4, 4)
 						End If
 						Y1 = Y2
@@ -368,6 +377,7 @@ Public Class CGraph
 		GuiSize = New SizeF
 		GuiSize = gr.MeasureString(UmString, TextFont)
 		gr.DrawString(UmString, TextFont, ColorUm, xPos + gWidth - GuiSize.Width, yPos)
+		gr.Dispose()
 		pic.Refresh()
 	End Sub
 	Public Sub SetValues(ByVal valore1 As Single, Optional ByVal valore2 As Single = 0, Optional ByVal valore3 As Single = 0, Optional ByVal valore4 As Single = 0, Optional rpm As Long = 0, Optional tinj As Double = 0.0)
@@ -493,9 +503,9 @@ Public Class CGraph
 		rpm = markedPoint.rpm
 		tinj = markedPoint.tinj
 		valMod = CInt(OldVal - NewVal)
-		LineTemp.Valori.Remove(markedPoint.numitem)
-		' Passing numitem as Before puts the new value back at the index just removed.
+		' Adding before numitem and then removing the old value keeps the new value at that index.
 		LineTemp.Valori.Add(CSng(NewVal), , markedPoint.numitem)
+		LineTemp.Valori.Remove(markedPoint.numitem + 1)
 
 		RowMap = My.Forms.FrmMain.fMappa.CalcRow(rpm)
 		ColMap = My.Forms.FrmMain.fMappa.CalcCol(tinj)
@@ -508,8 +518,8 @@ Public Class CGraph
 					' valMod ends as the difference for the last sample rewritten, while rpm and
 					' tinj always come from markedPoint.
 					valMod = CInt(OldVal - NewVal)
-					LineTemp.Valori.Remove(Index)
 					LineTemp.Valori.Add(CSng(NewVal), , Index)
+					LineTemp.Valori.Remove(Index + 1)
 				End If
 			End If
 		Next
@@ -590,6 +600,7 @@ Public Class CLed
 
 		If (valore > Max) Then valore = Max
 		If (valore < Min) Then valore = Min
+		Me.valore = valore
 		grTmp = Graphics.FromImage(pic.Image)
 		Angolo = (valore - Min) * (OffSetMax - OffsetMin) / (Max - Min)
 		Angolo = Round(Angolo, 2) + OffsetMin - 180
@@ -598,10 +609,13 @@ Public Class CLed
 		Angolo = 23 * (valore - Min) / (Max - Min)
 		grTmp.DrawImage(img, 0, 0)
 		For Index = 0 To CInt(Angolo - 1)
-			grTmp.DrawLine(New Pen(Color.Cyan, 4), arrayLed(Index).PosX, arrayLed(Index).PosY, arrayLed(Index).PosX, 23)
+			Using p As New Pen(Color.Cyan, 4)
+				grTmp.DrawLine(p, arrayLed(Index).PosX, arrayLed(Index).PosY, arrayLed(Index).PosX, 23)
+			End Using
 		Next
 		' Scale divides only the text, not the bar count.
 		grTmp.DrawString(Format(valore / Scale, Formato) & Unimis, TextFont, Brushes.Wheat, TextX, TextY)
+		grTmp.Dispose()
 		pic.Refresh()
 	End Sub
 	Private Sub display()
