@@ -181,6 +181,7 @@ Public Class TMap
                     Map(j, i) = CInt(valori(i))
                 Next
             Next
+            Return True
         Catch ex As Exception
             Last_Error = ex.Message
             Return False
@@ -227,6 +228,7 @@ Public Class TMap
             Next
         Next
         Map(0, 0) = 1
+        Return True
     End Function
 
 
@@ -250,6 +252,7 @@ Public Class TMap
                         lettura = lettura - 256
                     End If
                     Map(r, c) = lettura
+                    If lettura <> 0 Then Map(0, 0) = 1
 
                     pos += 2
                 Next
