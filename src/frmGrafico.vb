@@ -1,8 +1,8 @@
 Public Class FrmGrafico
 
     Public Sub CreaChart()
-        Dim sx As Integer = Me.Left + 1
-        Dim sy As Integer = Me.Top + 1
+        Dim sx As Integer = 1
+        Dim sy As Integer = 1
         ' With the designer's 569x344 form, the chart is 567x342.
         Dim x As Integer = Me.Width - 2
         Dim y As Integer = Me.Height - 2
