@@ -251,7 +251,9 @@ Partial Public Class FrmMain
             ' Off state is a black fill with a 2-pixel outline in the LED's own colour.
             gphLed.FillEllipse(Brushes.Black, pxs(numLed - 1) * scalax, pys(numLed - 1) * scalay, width * scalax, height * scalay)
             gphLed.DrawEllipse(penform, pxs(numLed - 1) * scalax, pys(numLed - 1) * scalay, width * scalax, height * scalay)
+            penform.Dispose()
         End If
+        gphLed.Dispose()
         pctImg.Refresh()
         BrushRedON.Dispose()
         BrushRedOFF.Dispose()
