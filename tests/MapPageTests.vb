@@ -31,6 +31,20 @@ Public Class MapPageTests
     End Sub
 
     <Fact>
+    Public Sub ProfileIsSentAfterASpaceTypedElsewhereAndWithABoxLeftAtAMinusSign()
+        TestEnv.LoadTexts()
+        Dim f As New Pegasus.FrmMappa
+        f.GetType().GetMethod("FrmMappa_KeyDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f, {f, New KeyEventArgs(Keys.Space)})
+        f.TextBox1.Text = "-"
+        f.TextBox6.Text = "12"
+        Chiama(f, "btInvia_Click")
+        Assert.Equal(0, PGAS.MappaSemplice(2))
+        Assert.Equal(12, PGAS.MappaSemplice(11))
+        Pegasus.My.MyProject.Forms.FrmMain.elios.StopTimer()
+        f.Dispose()
+    End Sub
+
+    <Fact>
     Public Sub AdaptationWritesTheMeasuredGasCorrectionIntoTheMap()
         Using cavo As New EcuCable()
             Dim main As Pegasus.FrmMain = Pegasus.My.MyProject.Forms.FrmMain
@@ -123,6 +137,20 @@ Public Class MapPageTests
             EcuCable.Attendi(Function() Not elios.AttesaMappaRead)
             Assert.Equal(3, PGAS.Settaggi.TipoInniettore)
             Assert.Equal(-7, PGAS.Mappa.Map(2, 5))
+            main.Dispose()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SendDataKeepsTheMapWhileTheUnitHasNotTakenTheSettings()
+        Using cavo As New EcuCable()
+            Dim main As Pegasus.FrmMain = Pegasus.My.MyProject.Forms.FrmMain
+            Dim elios As Pegasus.CElios = cavo.Collega(main.elios)
+            ' The unit stays silent, so it never confirms the settings, and the map is held back.
+            cavo.Comando("mute")
+            Chiama(main, "MenuSendMap_Click")
+            Assert.True(elios.AttesaWriteSetting)
+            Assert.False(elios.AttesaMappa)
             main.Dispose()
         End Using
     End Sub
