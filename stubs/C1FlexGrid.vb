@@ -1,5 +1,5 @@
 ' Stand-in for ComponentOne's C1FlexGrid grid control, written from the callers in src/
-' (FrmMappa, FrmLavoro, FrmMarche, Librearia, TMap, FrmMain.5) and not from the maker's code.
+' (FrmMappa, FrmLavoro, FrmMarche, Librearia, TMap, FrmMain.Menus) and not from the maker's code.
 ' Only the members those callers use exist. It is a working grid: it paints each cell's text,
 ' image, alignment and style colour with row 0 and column 0 as grey fixed headers, selects a cell
 ' with a click and a range with a drag or Shift+arrows, moves with the arrow keys, edits a single
