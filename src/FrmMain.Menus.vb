@@ -9,8 +9,8 @@ Partial Public Class FrmMain
         ShowForm(FormVisibile, True)
         If (OpenPgas And PGAS.Modificato = True) Then
             r = MsgBox("I dati sono stati cambiati." & vbCr & "Salvare le modifiche?", MsgBoxStyle.YesNoCancel)
-            ' 6 and 2 are the Yes and Cancel results of MsgBox. No carries on without saving.
-            If r = 6 Then
+            ' No carries on without saving.
+            If r = MsgBoxResult.Yes Then
                 CloseWindow = False
                 MenuSalva_Click(sender, e)
                 ' Still modified after the save means nothing was saved, so opening is abandoned
@@ -19,7 +19,7 @@ Partial Public Class FrmMain
                     AbilitaMenu()
                     Exit Sub
                 End If
-            ElseIf r = 2 Then
+            ElseIf r = MsgBoxResult.Cancel Then
                 AbilitaMenu()
                 Exit Sub
             End If
@@ -415,12 +415,12 @@ Partial Public Class FrmMain
         ' closes and discards changes.
         If OpenPgas And PGAS.Modificato = True Then
             r = MsgBox("I dati sono stati cambiati." & vbCr & "Salvare le modifiche?", MsgBoxStyle.YesNoCancel)
-            If r = 6 Then
+            If r = MsgBoxResult.Yes Then
                 CloseWindow = False
                 MenuSalva_Click(sender, e)
                 If PGAS.Modificato Then e.Cancel = True
             End If
-            If r = 2 Then e.Cancel = True
+            If r = MsgBoxResult.Cancel Then e.Cancel = True
         End If
         FormInClosing = True
         CloseWindow = True
@@ -436,11 +436,11 @@ Partial Public Class FrmMain
         If OpenPgas And PGAS.Modificato = True Then
 
             r = MsgBox(CText("I dati sono stati cambiati") & "." & vbCr & CText("Salvare le modifiche") & "?", MsgBoxStyle.YesNoCancel)
-            If r = 6 Then
+            If r = MsgBoxResult.Yes Then
                 CloseWindow = False
                 MenuSalva_Click(sender, e)
                 If PGAS.Modificato Then Exit Sub
-            ElseIf r = 2 Then
+            ElseIf r = MsgBoxResult.Cancel Then
                 Exit Sub
             End If
 
