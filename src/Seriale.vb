@@ -415,7 +415,7 @@ Public Class Seriale
                 ' Firmware above 1.3.99 is refused. flAck is left True so CheckAck fails, and the
                 ' port is closed. The message box appears once per unit number, because
                 ' NumEcuError remembers the last refused unit.
-                If CommonLib.VersCompare(VersFirmware, "1.3.99", True) > 0 Then
+                If CommonLib.VersCompare(VersFirmware, CommonLib.MaxVersFirmware, True) > 0 Then
                     If CommonLib.NumEcuError <> NumCentralina Then
                         MsgBox(Librearia.CText("ErrFmwVers"), MsgBoxStyle.Exclamation)
                     End If
@@ -486,7 +486,7 @@ Public Class Seriale
                     NumCentralina = NumCentralina * 65536
                     NumCentralina = NumCentralina + CLng("&h" & Mid(ComBuffer, 27, 4))
 
-                    If CommonLib.VersCompare(VersFirmware, "1.3.99", True) > 0 Then
+                    If CommonLib.VersCompare(VersFirmware, CommonLib.MaxVersFirmware, True) > 0 Then
                         If CommonLib.NumEcuError <> NumCentralina Then
                             MsgBox(Librearia.CText("ErrFmwVers"), MsgBoxStyle.Exclamation)
                         End If
