@@ -116,7 +116,7 @@ Public Class FrmLavoro
         Next
     End Sub
    
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnNuovo.Click
+    Private Sub BtnNuovo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnNuovo.Click
         BtnNuovo.Enabled = False
         BtnSalva.Enabled = True
         BtnAnnulla.Enabled = True

@@ -744,7 +744,7 @@ Partial Public Class FrmMain
 
     End Sub
 
-    Private Sub Lb5_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LbDiagnosi.Click
+    Private Sub LbDiagnosi_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LbDiagnosi.Click
         ShowForm(3, True)
     End Sub
 

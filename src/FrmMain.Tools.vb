@@ -201,7 +201,7 @@ Partial Public Class FrmMain
         FormInClosing = True
         Close()
     End Sub
-    Private Sub MenuItem24_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuTedesco.Click
+    Private Sub MenuTedesco_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuTedesco.Click
         ' The language is reloaded only when it changes, but the current page is always
         ' redisplayed.
         If Not LanguageSelected = "de" Then
@@ -239,7 +239,7 @@ Partial Public Class FrmMain
         FrmTestaIniettori.ShowDialog()
     End Sub
 
-    Private Sub Label6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LbUscita.Click
+    Private Sub LbUscita_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LbUscita.Click
         FormInClosing = True
         Close()
     End Sub

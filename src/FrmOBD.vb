@@ -203,7 +203,7 @@ Public Class FrmOBD
         obdSendCmd(OBD_READERR_CMD)
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnReset.Click
+    Private Sub BtnReset_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnReset.Click
 
 
         ' Polling stops during the reset. Both Sleep calls block the UI thread for about a second.
