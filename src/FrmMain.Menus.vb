@@ -223,7 +223,7 @@ Partial Public Class FrmMain
         width = 15
         height = 15
 
-        namepctImg = CStr("PicCommutatore")
+        namepctImg = "PicCommutatore"
         nn = Me.Controls.Find(namepctImg, True)
         pctImg = CType(nn(0), PictureBox)
 

@@ -204,7 +204,7 @@ Public Class TMap
                     cella = CStr(grid.Item(r, c))
                     ' Any non-empty cell sets the flag. This method never clears it.
                     If cella <> "" Then Map(0, 0) = 1
-                    If cella = "" Then cella = CStr(0)
+                    If cella = "" Then cella = "0"
                     ' A non-numeric cell throws, leaving the cells before it already written.
                     Map(r, c) = CInt(cella)
                 Next

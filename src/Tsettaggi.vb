@@ -132,8 +132,8 @@ Public Class Tsettaggi
         Next
         LabelSV = ""
         SVGiri = 0
-        SVWait = CSng(0)
-        SVTime = CSng(0)
+        SVWait = 0
+        SVTime = 0
 
     End Sub
 
