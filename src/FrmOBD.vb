@@ -415,39 +415,39 @@ Public Class FrmOBD
         Dim strOldGr As String = ""
 
         Try
-        myStreamReaderEnglish = My.Computer.FileSystem.OpenTextFileReader("d:\soft\eis\eliosx16\pegasusx16\documents\obdcodesen.txt")
-        myStreamReaderItalian = My.Computer.FileSystem.OpenTextFileReader("d:\soft\eis\eliosx16\pegasusx16\documents\obdcodesit.txt")
+            myStreamReaderEnglish = My.Computer.FileSystem.OpenTextFileReader("d:\soft\eis\eliosx16\pegasusx16\documents\obdcodesen.txt")
+            myStreamReaderItalian = My.Computer.FileSystem.OpenTextFileReader("d:\soft\eis\eliosx16\pegasusx16\documents\obdcodesit.txt")
 
 
-        ' Truncates the output before the appending writes.
-        My.Computer.FileSystem.WriteAllText("d:\soft\eis\eliosx16\pegasusx16\documents\obdcodes.txt", strText, False)
-        While myStreamReaderEnglish.Peek >= 0
-            strNewRisEn = myStreamReaderEnglish.ReadLine
-            strNewRisIt = myStreamReaderItalian.ReadLine
-            ' Lines are paired by position. The Italian line is expected to start with a field as
-            ' wide as the English line, and only the text after it is kept.
-            strNewRisIt = Mid(strNewRisIt, Len(strNewRisEn) + 1)
+            ' Truncates the output before the appending writes.
+            My.Computer.FileSystem.WriteAllText("d:\soft\eis\eliosx16\pegasusx16\documents\obdcodes.txt", strText, False)
+            While myStreamReaderEnglish.Peek >= 0
+                strNewRisEn = myStreamReaderEnglish.ReadLine
+                strNewRisIt = myStreamReaderItalian.ReadLine
+                ' Lines are paired by position. The Italian line is expected to start with a field as
+                ' wide as the English line, and only the text after it is kept.
+                strNewRisIt = Mid(strNewRisIt, Len(strNewRisEn) + 1)
 
-            strNewRisEn = Trim(strNewRisEn)
-            strNewRisIt = Trim(strNewRisIt)
+                strNewRisEn = Trim(strNewRisEn)
+                strNewRisIt = Trim(strNewRisIt)
 
-            ' An English line with no Italian text becomes the group prefix for the keys that
-            ' follow.
-            If Len(strNewRisEn) > 0 And Len(strNewRisIt) = 0 Then
-                strOldGr = strNewRisEn
-            End If
+                ' An English line with no Italian text becomes the group prefix for the keys that
+                ' follow.
+                If Len(strNewRisEn) > 0 And Len(strNewRisIt) = 0 Then
+                    strOldGr = strNewRisEn
+                End If
 
-            If Len(strNewRisEn) > 0 And Len(strNewRisIt) > 0 Then
+                If Len(strNewRisEn) > 0 And Len(strNewRisIt) > 0 Then
 
-                strText = "it." & strOldGr & "=" & strNewRisIt & vbCrLf
-                My.Computer.FileSystem.WriteAllText("d:\soft\eis\eliosx16\pegasusx16\documents\obdcodes.txt", strText, True)
+                    strText = "it." & strOldGr & "=" & strNewRisIt & vbCrLf
+                    My.Computer.FileSystem.WriteAllText("d:\soft\eis\eliosx16\pegasusx16\documents\obdcodes.txt", strText, True)
 
-                strText = "en." & strOldGr & "=" & strNewRisEn & vbCrLf & vbCrLf
-                My.Computer.FileSystem.WriteAllText("d:\soft\eis\eliosx16\pegasusx16\documents\obdcodes.txt", strText, True)
+                    strText = "en." & strOldGr & "=" & strNewRisEn & vbCrLf & vbCrLf
+                    My.Computer.FileSystem.WriteAllText("d:\soft\eis\eliosx16\pegasusx16\documents\obdcodes.txt", strText, True)
 
-            End If
+                End If
 
-        End While
+            End While
 
         Finally
             If myStreamReaderEnglish IsNot Nothing Then myStreamReaderEnglish.Close()
