@@ -95,12 +95,9 @@ Partial Public Class FrmMain
                 FlagReload = True
                 elios.Disconnect()
                 Thread.Sleep(1000)
-                TimerMain.Enabled = True
-                elios.StarTimer()
-            Else
-                TimerMain.Enabled = True
-                elios.StarTimer()
             End If
+            TimerMain.Enabled = True
+            elios.StarTimer()
         End If
         BootFlag = False
     End Sub
