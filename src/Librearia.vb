@@ -342,7 +342,7 @@ Module Librearia
         Try
             smtp.Host = "smtp.mail.example"
             smtp.UseDefaultCredentials = False
-            smtp.Credentials = New Net.NetworkCredential("sender@mail.example", "PASSWORD")
+            smtp.Credentials = New Net.NetworkCredential(System.Configuration.ConfigurationManager.AppSettings("MailUtente"), System.Configuration.ConfigurationManager.AppSettings("MailPassword"))
 
 
             ' Every failure, sending included, is only shown in a message box and never reaches
