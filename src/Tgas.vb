@@ -423,14 +423,20 @@ Public Class TGAS
 
 
             End If
-            If dbMap.EseguiSql(q) < 0 Then
+            Dim righe As Integer = dbMap.EseguiSql(q)
+            If righe < 0 Then
                 Last_Error = dbMap.Last_Error
                 Return False
             End If
+            ' A record that no row holds under its keys (one imported from a file) is added instead.
+            If righe = 0 And Not insert Then Return SalvaDB(True)
+            ' The record takes the id of the row it was saved in, the one overwritten included.
             If insert Then
                 dbMap.DammiDTB("select max(id) from Archivio")
-                id = dbMap.DTB.Rows(0)(0).ToString
+            Else
+                dbMap.DammiDTB("select id from Archivio where marca=? and modello=? and descrizione=?", Marca, Modello, Descrizione)
             End If
+            id = dbMap.DTB.Rows(0)(0).ToString
             Return True
         Catch ex As Exception
             Last_Error = ex.Message

@@ -89,12 +89,23 @@ Public Class ArchiveTests
         End Using
         db.DammiDTB("Select id, IdCliente from Archivio")
         Assert.Equal(1L, db.DTB.Rows.Cast(Of DataRow).Single()("IdCliente"))
-        ' The printed card shows the record and its customer.
-        Using card As New Pegasus.FrmScheda With {.id = db.DTB.Rows(0)("id").ToString}
+        ' The printed card is the one of the row overwritten, with the record and its customer.
+        Assert.Equal(db.DTB.Rows(0)("id").ToString, Pegasus.Librearia.PGAS.id)
+        Using card As New Pegasus.FrmScheda With {.id = Pegasus.Librearia.PGAS.id}
             card.VisualizzaDati()
             Assert.Equal("PUNTO", card.TxModello.Text)
             Assert.Equal("MARIO", card.TxNome.Text)
         End Using
+        ' A record imported from a file, which no row holds, is added when saved under its own keys.
+        Pegasus.Librearia.PGAS = New Pegasus.TGAS With {.Marca = "FIAT", .Modello = "PANDA", .Descrizione = "1.1"}
+        Using f As New Pegasus.FrmSalva, dialogs As New DialogAnswerer("OK")
+            f.Show()
+            Raise(f.imgConferma, "OnClick")
+            Assert.Empty(dialogs.Texts)
+        End Using
+        db.DammiDTB("Select id, Modello from Archivio order by id")
+        Assert.Equal("PANDA", db.DTB.Rows(1)("Modello"))
+        Assert.Equal(db.DTB.Rows(1)("id").ToString, Pegasus.Librearia.PGAS.id)
     End Sub
 
     <Fact>
@@ -141,9 +152,14 @@ Public Class ArchiveTests
 
     <Fact>
     Public Sub WorkLogSavesAnInterventionListsItWithItsDateAndEditsIt()
+        Dim elios As Pegasus.CElios = Pegasus.My.MyProject.Forms.FrmMain.elios
+        elios.stCALNum = 1 : elios.stCALFirstDD = 14 : elios.stCALFirstMM = 12 : elios.stCALFirstYY = 26
         Using f As New Pegasus.FrmLavoro, errors As New DialogAnswerer("OK")
             f.Show()
             Application.DoEvents()
+            elios.stCALNum = 0
+            ' The unit's first calibration, as it reports day, month and year.
+            Assert.Equal("14/12/2026", f.LblDataPrima.Text)
             f.BtnNuovo.PerformClick()
             f.TxtKm.Text = "12500"
             f.TxtDescr.Text = "TAGLIANDO D'ESTATE"
